@@ -51,7 +51,6 @@ Public Class RenameD
                 fMain.ListB.Items(ist).Remove()
                 Dim item As ListViewItem
                 item = New ListViewItem(test.Text, 0, groupd)
-                groupd.Items.Add(item)
                 item.SubItems.Add(tparent.Text.Remove(tparent.Text.Length - 1, 1))
                 fMain.ListB.AutoResizeColumns(ColumnHeaderAutoResizeStyle.ColumnContent)
                 fMain.ListB.Items.AddRange(New ListViewItem() {item})
@@ -74,7 +73,6 @@ Public Class RenameD
                 Dim item2 As ListViewItem
                 ' Count minus one is the index of the icon just added.
                 item2 = New ListViewItem(test.Text & texten.Text, fMain.ximg - 1, groupf)
-                groupf.Items.Add(item2)
                 item2.SubItems.Add(tparent.Text)
                 Dim fsize As Integer
                 fsize = My.Computer.FileSystem.GetFileInfo(tparent.Text & "\" & test.Text & texten.Text).Length

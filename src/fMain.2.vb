@@ -76,7 +76,6 @@ Partial Public Class fMain
                         gfold = gf.Remove(0, gfolder.Length + 1)
                         gfile = New ListViewItem(gfold, 0, g)
 
-                        g.Items.Add(gfile)
                         gfile.SubItems.Add(gfolder)
 
                         status.lstatus.Text = "Scanning in " & gf

@@ -37,7 +37,6 @@ Partial Public Class fMain
                     ' Folders always use image index 0, and each file uses the icon added just
                     ' before it.
                     Dim dolly As New ListViewItem(pp, 0, folderG)
-                    folderG.Items.Add(dolly)
                     dolly.SubItems.Add(ssp)
                     status.lstatus.Text = "Scanning in " + ssp
                     status.ShowDialog()
@@ -138,7 +137,6 @@ Partial Public Class fMain
                         ' characters and becomes "Docs".
                         Dim mypath As String = path.Remove(0, parent.Length + 1)
                         Dim folder As New ListViewItem(mypath, 0, folderG)
-                        folderG.Items.Add(folder)
                         status.lstatus.Text = "Scanning in " + parent
                         status.ShowDialog()
                         folder.SubItems.Add(parent)
