@@ -64,9 +64,10 @@ Public Class fWizard
     End Sub
 
     Private Sub bcustom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bcustom.Click
-        ' The form is hidden, not closed, so the choice is not saved yet.
+        ' The form is hidden while Customize shows, and closes after it, which saves the choice.
         Me.Visible = False
         My.Forms.fCustomz.ShowDialog(My.Forms.fMain)
+        Me.Close()
     End Sub
 
     Private Sub bhelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bhelp.Click

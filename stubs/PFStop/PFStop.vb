@@ -4,7 +4,8 @@
 ' taken from the working directory that the program shares with it.
 Module PFStop
 
-    Const Flag As String = "C:\Alrotro\PFStop.sni"
+    ' Mono finds a relative path with backslashes only once it is made full.
+    ReadOnly Flag As String = IO.Path.GetFullPath("C:\Alrotro\PFStop.sni")
 
     Sub Main()
         Dim window As New Form

@@ -10,6 +10,8 @@ Imports SollaTec.My
 ''' </summary>
 Friend Module Ui
 
+    Private ReadOnly folders As New List(Of String)
+
     ''' <summary>
     ''' Runs the steps from default settings, with the status messages and the wizard off.
     ''' </summary>
@@ -32,6 +34,10 @@ Friend Module Ui
         worker.SetApartmentState(ApartmentState.STA)
         worker.Start()
         worker.Join()
+        For Each folder As String In folders
+            Directory.Delete(folder, True)
+        Next
+        folders.Clear()
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
@@ -86,11 +92,12 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
-    ''' A new empty folder for one test.
+    ''' A new empty folder for one test, deleted when the test ends.
     ''' </summary>
     Friend Function NewFolder() As String
         Dim folder As String = Path.Combine(Path.GetTempPath(), "sollatec-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
+        folders.Add(folder)
         Return folder
     End Function
 End Module
