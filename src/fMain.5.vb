@@ -52,7 +52,7 @@ Partial Public Class fMain
                 ' The stop marker is checked before each extension, inside each file loop and
                 ' before each folder. Exit For leaves only the innermost loop, so the outer loops
                 ' stop on their own next check.
-                If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
+                If Not My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
                 ' A length of 3 means a drive root such as "C:\". Only the root's own files are
                 ' listed here. Its subfolders are reached only through the ListF entries below.
                 If tfolder.Text.Length = 3 Then
@@ -87,7 +87,7 @@ Partial Public Class fMain
                             ' below ends the listing for this extension in this location.
                             Dim numt As Integer = CInt(tfnum.Text)
                             tfnum.Text = numt + 1
-                            If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
+                            If Not My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
                         Next
                     Catch ex As Exception
 
@@ -97,7 +97,7 @@ Partial Public Class fMain
                 ' to it. With "C:\", the entry "Music" searches "C:\Music" and everything below
                 ' it.
                 For Each item As String In ListF.Items
-                    If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
+                    If Not My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
                     status.lstatus.Text = "Scanning in " & tfolder.Text & item & "    for " & exmusic & " files"
                     status.ShowDialog()
                     Try
@@ -120,7 +120,7 @@ Partial Public Class fMain
                             ListB.Items.AddRange(New ListViewItem() {iLBItem})
                             Dim numt As Integer = CInt(tfnum.Text)
                             tfnum.Text = numt + 1
-                            If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
+                            If Not My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
                         Next
                     Catch ex As Exception
 
@@ -136,7 +136,7 @@ Partial Public Class fMain
         End If
         If chkVDO.Checked = True Then
             For Each exDIOs As String In My.Settings.MediaVDO
-                If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
+                If Not My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
                 Dim FileVDO As String = "*" & tfile.Text & "*" & exDIOs
                 If tfolder.Text.Length = 3 Then
                     Try
@@ -158,14 +158,14 @@ Partial Public Class fMain
                             ListB.Items.AddRange(New ListViewItem() {iLBItem})
                             Dim numt As Integer = CInt(tfnum.Text)
                             tfnum.Text = numt + 1
-                            If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
+                            If Not My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
                         Next
                     Catch ex As Exception
 
                     End Try
                 End If
                 For Each item As String In ListF.Items
-                    If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
+                    If Not My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
                     status.lstatus.Text = "Scanning in " & tfolder.Text & item & "    for " & exDIOs & " files"
                     status.ShowDialog()
                     Try
@@ -186,7 +186,7 @@ Partial Public Class fMain
                             ListB.Items.AddRange(New ListViewItem() {iLBItem})
                             Dim numt As Integer = CInt(tfnum.Text)
                             tfnum.Text = numt + 1
-                            If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
+                            If Not My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
                         Next
                     Catch ex As Exception
 
@@ -200,7 +200,7 @@ Partial Public Class fMain
         End If
         If chkPic.Checked = True Then
             For Each exPic As String In My.Settings.MediaPic
-                If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
+                If Not My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
                 Dim FilePic As String = "*" & tfile.Text & "*" & exPic
                 If tfolder.Text.Length = 3 Then
                     Try
@@ -222,14 +222,14 @@ Partial Public Class fMain
                             ListB.Items.AddRange(New ListViewItem() {iLBItem})
                             Dim numt As Integer = CInt(tfnum.Text)
                             tfnum.Text = numt + 1
-                            If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
+                            If Not My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
                         Next
                     Catch ex As Exception
 
                     End Try
                 End If
                 For Each item As String In ListF.Items
-                    If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
+                    If Not My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
                     status.lstatus.Text = "Scanning in " & tfolder.Text & item & "    for " & exPic & " files"
                     status.ShowDialog()
                     Try
@@ -250,7 +250,7 @@ Partial Public Class fMain
                             ListB.Items.AddRange(New ListViewItem() {iLBItem})
                             Dim numt As Integer = CInt(tfnum.Text)
                             tfnum.Text = numt + 1
-                            If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
+                            If Not My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
                         Next
                     Catch ex As Exception
 
@@ -260,7 +260,7 @@ Partial Public Class fMain
                     i = i + 1
                     ProgressBar1.Value = i
                 End If
-                If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
+                If Not My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
             Next
             If chkevery.Checked = False Then ProgressBar1.Style = ProgressBarStyle.Marquee
         End If
@@ -302,7 +302,7 @@ Partial Public Class fMain
             If Drivefiles.IsReady Then
                 tfolder.Text = Drivefiles.Name
                 BmediaFiles_Click(sender, e)
-                If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
+                If Not My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then Exit For
             End If
             ' Every drive is counted whether or not it was ready, so Value ends at Maximum unless
             ' the stop marker ends the loop first.
@@ -313,8 +313,7 @@ Partial Public Class fMain
         bfinish_Click(sender, e)
         prosearch.Visible = False
         pfinish.Visible = True
-        ' The stop marker is removed once the run ends. Otherwise it would remain on disk and stop
-        ' the next scan at its first check.
+        ' The stop marker is removed once the run ends, which also closes the stop helper.
         If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") Then My.Computer.FileSystem.DeleteFile("C:\Alrotro\PFStop.sni")
         lstatus.Text = "All tmedia scans were finished"
     End Sub

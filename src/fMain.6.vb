@@ -23,9 +23,9 @@ Partial Public Class fMain
                     FilePath = FilePath.Remove(0, 3)
                     ListF.Items.Add(FilePath)
 
-                    ' The stop marker is checked after each item, so creating the file ends the
+                    ' The stop marker is checked after each item, so deleting the file ends the
                     ' loop at the next step.
-                    If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") = True Then
+                    If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") = False Then
                         Exit For
                     End If
                 Next
@@ -90,7 +90,7 @@ Partial Public Class fMain
                         End If
 
                     End If
-                    If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") = True Then
+                    If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") = False Then
                         Exit For
                     End If
                 Next
@@ -174,7 +174,7 @@ Partial Public Class fMain
                     tfnum.Text = CStr(stnum + 1)
                 End If
 
-                If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") = True Then
+                If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") = False Then
                     filecon = ""
                     Exit For
                 End If
@@ -229,7 +229,7 @@ Partial Public Class fMain
                         End If
 
                     End If
-                    If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") = True Then
+                    If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") = False Then
                         filecon = ""
                         Exit For
                     End If
@@ -251,7 +251,7 @@ Partial Public Class fMain
 
             ' The inner Exit For leaves only the current folder, so the marker is checked again to
             ' skip the remaining folders.
-            If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") = True Then
+            If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") = False Then
                 Exit For
             End If
 
@@ -294,7 +294,7 @@ Partial Public Class fMain
                 tfolder.Text = Drive.Name
                 bProFiles_Click(sender, e)
 
-                If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") = True Then
+                If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") = False Then
                     Exit For
 
                 End If
@@ -308,8 +308,8 @@ Partial Public Class fMain
         bfinish_Click(sender, e)
         prosearch.Visible = False
         pfinish.Visible = True
-        ' The marker is deleted only after the drive loop, so the check after each drive can still
-        ' see it and end the loop.
+        ' The marker is deleted only after the drive loop, so the check after each drive still finds
+        ' it while the scan goes on.
         If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") = True Then My.Computer.FileSystem.DeleteFile("C:\Alrotro\PFStop.sni")
         lstatus.Text = "All tmedia scans were finished"
     End Sub
@@ -326,7 +326,7 @@ Partial Public Class fMain
                     FilePath = FilePath.Remove(0, 3)
                     ListF.Items.Add(FilePath)
 
-                    If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") = True Then
+                    If My.Computer.FileSystem.FileExists("C:\Alrotro\PFStop.sni") = False Then
                         Exit For
                     End If
                 Next

@@ -80,6 +80,19 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
+    ''' Answers each message box (MsgBox) that opens from now on, with its text and buttons.
+    ''' </summary>
+    Friend Sub OnMessageBox(ByVal answer As Action(Of Form))
+        Dim watch As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler watch.Tick, Sub()
+                                   For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible AndAlso f.GetType().Name = "MessageBoxForm").ToList()
+                                       answer(box)
+                                   Next
+                               End Sub
+        watch.Start()
+    End Sub
+
+    ''' <summary>
     ''' Searches a folder as the user does: "Search everywhere" unticked, a folder, a phrase and the
     ''' Search button. It returns once the scan has finished.
     ''' </summary>
