@@ -43,7 +43,7 @@ Public Class RenameD
 
         'to check if it a file or folder
         If texten.Text = Nothing Then
-            If My.Computer.FileSystem.DirectoryExists(tparent.Text & test.Text & texten.Text) Then
+            If My.Computer.FileSystem.DirectoryExists(tparent.Text & "\" & test.Text & texten.Text) Then
             Else
                 My.Computer.FileSystem.RenameDirectory(tpath.Text, test.Text)
                 Dim ist As Integer
@@ -51,7 +51,7 @@ Public Class RenameD
                 fMain.ListB.Items(ist).Remove()
                 Dim item As ListViewItem
                 item = New ListViewItem(test.Text, 0, groupd)
-                item.SubItems.Add(tparent.Text.Remove(tparent.Text.Length - 1, 1))
+                item.SubItems.Add(tparent.Text)
                 fMain.ListB.AutoResizeColumns(ColumnHeaderAutoResizeStyle.ColumnContent)
                 fMain.ListB.Items.AddRange(New ListViewItem() {item})
             End If

@@ -374,7 +374,7 @@ Partial Public Class fMain
         Me.AcceptButton = bcheck
     End Sub
 
-    Private Sub pweb_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub pweb_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles pweb.VisibleChanged
         bback.Enabled = False
         bfowad.Enabled = False
     End Sub

@@ -111,15 +111,15 @@ Partial Public Class fMain
         bfinish_Click(sender, e)
     End Sub
 
-    Private Sub CustomizeToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles maz.Click
+    Private Sub CustomizeToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles maz.Click, CustomizeToolStripMenuItem.Click, ToolStripMenuItem19.Click
         ListB.Sorting = Windows.Forms.SortOrder.Ascending
     End Sub
 
-    Private Sub OptionsToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles mza.Click
+    Private Sub OptionsToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles mza.Click, OptionsToolStripMenuItem1.Click, ToolStripMenuItem20.Click
         ListB.Sorting = Windows.Forms.SortOrder.Descending
     End Sub
 
-    Private Sub NoneToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles mnone.Click
+    Private Sub NoneToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles mnone.Click, NoneToolStripMenuItem.Click, ToolStripMenuItem21.Click
         ListB.Sorting = Windows.Forms.SortOrder.None
     End Sub
 
@@ -266,7 +266,7 @@ Partial Public Class fMain
         Dim remember As String = My.Settings.savepath
         If ListB.Enabled = True Then
             If ListB.Items.Count = 0 Then
-            Else
+            ElseIf FolderSaveD.ShowDialog() = DialogResult.OK Then
                 My.Settings.savepath = FolderSaveD.SelectedPath
                 Bstop_Click(sender, e)
                 lstatus.Text = "Results saved to the folder " & My.Settings.savepath

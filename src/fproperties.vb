@@ -182,9 +182,11 @@ Public Class fproperties
     End Sub
 
     ''' <summary>
-    ''' Stops the timer, so the last total shown stays in place.
+    ''' Shows the final total once more, since the worker can end before the timer's first tick,
+    ''' then stops the timer, so that total stays in place.
     ''' </summary>
     Private Sub BackgroundSearch_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundSearch.RunWorkerCompleted
+        tupdate_Tick(sender, e)
         tupdate.Enabled = False
         lffsize.ForeColor = Color.Black
     End Sub

@@ -5,12 +5,16 @@ Imports SollaTec.My
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Runs each test on a new STA thread, where the program's forms get fresh default instances, the
-''' same ones its own code reaches through My.Forms.
+''' Runs every test on one STA thread, as the program runs on one: Mono hands the results of
+''' background work to the first thread that made a form. Between tests the program's forms, its
+''' My.Forms default instances and the tests' dialog timers are thrown away.
 ''' </summary>
 Friend Module Ui
 
     Private ReadOnly folders As New List(Of String)
+    Private ReadOnly timers As New List(Of Windows.Forms.Timer)
+    Private ReadOnly work As New Concurrent.BlockingCollection(Of Action)
+    Private uiThread As Thread
 
     ''' <summary>
     ''' Runs the steps from default settings, with the status messages and the wizard off.
@@ -19,26 +23,52 @@ Friend Module Ui
         MySettings.Default.Reset()
         MySettings.Default.Notif = False
         MySettings.Default.wizard = False
+        If uiThread Is Nothing Then
+            uiThread = New Thread(Sub()
+                                      SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+                                      For Each task As Action In work.GetConsumingEnumerable()
+                                          task()
+                                      Next
+                                  End Sub)
+            uiThread.IsBackground = True
+            uiThread.SetApartmentState(ApartmentState.STA)
+            uiThread.Start()
+        End If
         Dim failure As Exception = Nothing
-        Dim worker As New Thread(Sub()
-                                     Try
-                                         steps()
-                                     Catch ex As Exception
-                                         failure = ex
-                                     Finally
-                                         For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                             open.Dispose()
-                                         Next
-                                     End Try
-                                 End Sub)
-        worker.SetApartmentState(ApartmentState.STA)
-        worker.Start()
-        worker.Join()
+        Dim done As New ManualResetEventSlim()
+        work.Add(Sub()
+                     Try
+                         steps()
+                     Catch ex As Exception
+                         failure = ex
+                     Finally
+                         ThrowAwayForms()
+                         done.Set()
+                     End Try
+                 End Sub)
+        done.Wait()
         For Each folder As String In folders
             Directory.Delete(folder, True)
         Next
         folders.Clear()
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    Private Sub ThrowAwayForms()
+        For Each watch In timers
+            watch.Dispose()
+        Next
+        timers.Clear()
+        For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
+            open.Dispose()
+        Next
+        For Each field As FieldInfo In GetType(MyProject.MyForms).GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+            If GetType(Form).IsAssignableFrom(field.FieldType) Then
+                Dim instance = CType(field.GetValue(MyProject.Forms), Form)
+                If instance IsNot Nothing Then instance.Dispose()
+                field.SetValue(MyProject.Forms, Nothing)
+            End If
+        Next
     End Sub
 
     ''' <summary>
@@ -68,10 +98,11 @@ Friend Module Ui
     ''' Answers the next dialog of type T that opens, such as one that ShowDialog holds open, from a
     ''' timer on this thread.
     ''' </summary>
-    Friend Sub OnDialog(Of T As Form)(ByVal answer As Action(Of T))
+    Friend Sub OnDialog(Of T As Form)(ByVal answer As Action(Of T), Optional ByVal typeName As String = Nothing)
         Dim watch As New Windows.Forms.Timer With {.Interval = 50}
+        timers.Add(watch)
         AddHandler watch.Tick, Sub()
-                                   Dim dialog As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) f.Visible)
+                                   Dim dialog As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) f.Visible AndAlso (typeName Is Nothing OrElse f.GetType().Name = typeName))
                                    If dialog Is Nothing Then Return
                                    watch.Stop()
                                    answer(dialog)
@@ -80,10 +111,19 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
+    ''' Answers the next folder dialog (FolderBrowserDialog) that opens, as its OK or Cancel button
+    ''' does, keeping the folder that its SelectedPath holds.
+    ''' </summary>
+    Friend Sub OnFolderDialog(ByVal answer As DialogResult)
+        OnDialog(Of Form)(Sub(dialog) dialog.DialogResult = answer, "DialogForm")
+    End Sub
+
+    ''' <summary>
     ''' Answers each message box (MsgBox) that opens from now on, with its text and buttons.
     ''' </summary>
     Friend Sub OnMessageBox(ByVal answer As Action(Of Form))
         Dim watch As New Windows.Forms.Timer With {.Interval = 50}
+        timers.Add(watch)
         AddHandler watch.Tick, Sub()
                                    For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible AndAlso f.GetType().Name = "MessageBoxForm").ToList()
                                        answer(box)
