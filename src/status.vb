@@ -27,7 +27,9 @@ Public Class status
         If My.Settings.Notif = True Then
             tend.Enabled = True
         Else
-            Me.Close()
+            ' Closed once Load has returned: Mono disposes a form that closes while Show is still
+            ' showing it, and the caller's next step then fails.
+            BeginInvoke(New MethodInvoker(AddressOf Close))
         End If
     End Sub
 

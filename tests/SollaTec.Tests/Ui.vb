@@ -96,16 +96,24 @@ Friend Module Ui
 
     ''' <summary>
     ''' Answers the next dialog of type T that opens, such as one that ShowDialog holds open, from a
-    ''' timer on this thread.
+    ''' timer on this thread. The answer waits until the dialog has shown for a moment, as a user's
+    ''' would, since Mono runs timers while a dialog's Load is still going on.
     ''' </summary>
     Friend Sub OnDialog(Of T As Form)(ByVal answer As Action(Of T), Optional ByVal typeName As String = Nothing)
         Dim watch As New Windows.Forms.Timer With {.Interval = 50}
         timers.Add(watch)
+        Dim seen As T = Nothing
+        Dim seenAt As Date
         AddHandler watch.Tick, Sub()
                                    Dim dialog As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) f.Visible AndAlso (typeName Is Nothing OrElse f.GetType().Name = typeName))
                                    If dialog Is Nothing Then Return
-                                   watch.Stop()
-                                   answer(dialog)
+                                   If dialog IsNot seen Then
+                                       seen = dialog
+                                       seenAt = Now
+                                   ElseIf Now > seenAt.AddMilliseconds(300) Then
+                                       watch.Stop()
+                                       answer(dialog)
+                                   End If
                                End Sub
         watch.Start()
     End Sub
