@@ -54,7 +54,7 @@ Friend Module Ui
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
-    Private Sub ThrowAwayForms()
+    Friend Sub ThrowAwayForms()
         For Each watch In timers
             watch.Dispose()
         Next
@@ -80,6 +80,14 @@ Friend Module Ui
         Dim main As SollaTec.fMain = MyProject.Forms.fMain
         main.Show()
         Return main
+    End Function
+
+    ''' <summary>
+    ''' Starts the program again, as a new process would: with new forms and the saved settings.
+    ''' </summary>
+    Friend Function Restart(ByVal ParamArray args As String()) As SollaTec.fMain
+        ThrowAwayForms()
+        Return StartProgram(args)
     End Function
 
     ''' <summary>
