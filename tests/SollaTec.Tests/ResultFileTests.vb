@@ -38,4 +38,20 @@ Public Class ResultFileTests
                    Assert.Equal(0, main.ListB.Items.Count)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ResultsSavedBeforeARestartComeBackAtStart()
+        Dim folder = Ui.NewFolder()
+        File.WriteAllText(Path.Combine(folder, "kept.txt"), "1")
+        Ui.Run(Sub()
+                   MySettings.Default.savepath = Path.Combine(Ui.NewFolder(), "results")
+                   Dim main = Ui.StartProgram()
+                   Ui.Search(main, folder, "kept")
+                   main.SaveToolStripMenuItem1.PerformClick()
+                   MySettings.Default.saved = True
+                   main = Ui.Restart()
+                   Assert.Equal({"kept.txt"}, main.ListB.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+                   Assert.False(MySettings.Default.saved)
+               End Sub)
+    End Sub
 End Class
