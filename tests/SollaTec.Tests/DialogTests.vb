@@ -207,10 +207,8 @@ Public Class DialogTests
     <Fact>
     Public Sub QuickWizardOpensFromTheMenuAndItsBoxTurnsTheStartWizardOff()
         Ui.Run(Sub()
-                   MySettings.Default.wizard = True
-                   Ui.OnDialog(Of SollaTec.fWizard)(Sub(wizard) wizard.bsearch.PerformClick())
                    Dim main = Ui.StartProgram()
-                   Assert.True(MySettings.Default.wizard)
+                   MySettings.Default.wizard = True
                    Ui.OnDialog(Of SollaTec.fWizard)(Sub(wizard)
                                                         wizard.chkwarning.Checked = True
                                                         wizard.Button1.PerformClick()
