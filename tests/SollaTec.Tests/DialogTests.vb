@@ -184,7 +184,6 @@ Public Class DialogTests
                                                         warning.Bsave.PerformClick()
                                                     End Sub)
                    main.chkread.Checked = True
-                   Ui.WaitFor(Function() True)
                    Assert.False(shown)
                End Sub)
     End Sub
