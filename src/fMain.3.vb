@@ -354,6 +354,8 @@ Partial Public Class fMain
         If ListB.Columns(2).Width < 60 Then
             ListB.Columns(2).Width = 60
         End If
+        ' In the Small view no column may stay narrower than an item (see mSmall_Click).
+        If ListB.View = View.SmallIcon Then mSmall_Click(sender, e)
         '=======================
         If restore = True Then
             status.tend.Interval = 2000

@@ -384,7 +384,14 @@ Partial Public Class fMain
 
     Friend Sub mSmall_Click(sender As System.Object, e As System.EventArgs) Handles mSmall.Click
         mLarge_Click(sender, e)
+        ' Mono sets the Small icons in cells as wide as the narrowest column, and a column still to
+        ' be fitted to its content (-1) gets its width only in the Detail view. So the widths are
+        ' fitted there first, and no column is left narrower than an item.
+        ListB.View = View.Details
         ListB.View = View.SmallIcon
+        For Each column As ColumnHeader In ListB.Columns
+            If ListB.Items.Count > 0 Then column.Width = Math.Max(column.Width, ListB.Items(0).Bounds.Width)
+        Next
         mLarge.Checked = False
         mSmall.Checked = True
         mTile.Checked = False

@@ -67,7 +67,7 @@ Partial Public Class fMain
     End Sub
 
     Private Sub ToolStripMenuItem3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
-        System.Diagnostics.Process.Start("http://creations.example")
+        Process.Start("http://creations.example")
     End Sub
 
     Private Sub chkread_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkread.CheckedChanged

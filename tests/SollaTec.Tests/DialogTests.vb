@@ -167,9 +167,14 @@ Public Class DialogTests
     Public Sub ReadContentWarningCancelUnticksOkKeepsAndItsBoxTurnsItOff()
         Ui.Run(Sub()
                    Dim main = Ui.StartProgram()
-                   Ui.OnDialog(Of SollaTec.fmemory)(Sub(warning) warning.Bclose.PerformClick())
+                   Dim text As String = ""
+                   Ui.OnDialog(Of SollaTec.fmemory)(Sub(warning)
+                                                        text = warning.Label8.Text
+                                                        warning.Bclose.PerformClick()
+                                                    End Sub)
                    main.chkread.Checked = True
                    Assert.False(main.chkread.Checked)
+                   Assert.Contains("much slower than a search by name", text)
                    Ui.OnDialog(Of SollaTec.fmemory)(Sub(warning)
                                                         warning.chkwarning.Checked = True
                                                         warning.Bsave.PerformClick()

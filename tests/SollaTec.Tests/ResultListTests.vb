@@ -29,11 +29,19 @@ Public Class ResultListTests
         Row(main, name).Selected = True
     End Sub
 
+    ''' <summary>
+    ''' The search runs in the Small view, the saved style, and every switch to Small comes from
+    ''' another view; each time every row has its own place.
+    ''' </summary>
     <Fact>
     Public Sub ViewsFromStyleMenuAndItemMenuAreKeptInSettings()
         Ui.Run(Sub()
                    Dim main As SollaTec.fMain = Nothing
+                   MySettings.Default.style = 2
                    SearchedFolder(main)
+                   Dim rows = main.ListB.Items.Cast(Of ListViewItem)
+                   Dim apart = Function() Not rows.Any(Function(a) rows.Any(Function(b) b IsNot a AndAlso b.Bounds.IntersectsWith(a.Bounds)))
+                   Assert.True(apart())
                    Dim views = {Tuple.Create(main.mLarge, main.Lmlarge, View.LargeIcon, 0), Tuple.Create(main.mDetails, main.lmdetails, View.Details, 1),
                                 Tuple.Create(main.mSmall, main.lmsmall, View.SmallIcon, 2), Tuple.Create(main.mList, main.lmlist, View.List, 3),
                                 Tuple.Create(main.mTile, main.lmtiles, View.Tile, 4)}
@@ -45,6 +53,7 @@ Public Class ResultListTests
                            Assert.Equal(v.Item3, main.ListB.View)
                            Assert.Equal(v.Item4, MySettings.Default.style)
                            Assert.True(v.Item1.Checked AndAlso v.Item2.Checked)
+                           If v.Item3 = View.SmallIcon Then Assert.True(apart())
                        Next
                    Next
                End Sub)
@@ -89,6 +98,40 @@ Public Class ResultListTests
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' A stand-in xdg-open, first on PATH, writes down what each opener hands it.
+    ''' </summary>
+    <Fact>
+    Public Sub ExecuteOpenContainingFolderAndGoOnlineHandTheirTargetToTheOpener()
+        Dim opener = Ui.NewFolder()
+        Dim handed = Path.Combine(opener, "handed")
+        File.WriteAllText(Path.Combine(opener, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" >> """ & handed & """" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x """ & Path.Combine(opener, "xdg-open") & """").WaitForExit()
+        Dim systemPath = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", opener & ":" & systemPath)
+        Try
+            Ui.Run(Sub()
+                       Dim main As SollaTec.fMain = Nothing
+                       Dim root = SearchedFolder(main)
+                       Dim boxes As Integer = 0
+                       Ui.OnMessageBox(Sub(box)
+                                           boxes += 1
+                                           box.Close()
+                                       End Sub)
+                       SelectRow(main, "item1.txt")
+                       main.ExecuteItemToolStripMenuItem.PerformClick()
+                       main.OpenContainingFolderToolStripMenuItem.PerformClick()
+                       main.ToolStripMenuItem3.PerformClick()
+                       Ui.WaitFor(Function() File.Exists(handed) AndAlso File.ReadAllLines(handed).Length = 3)
+                       Assert.Equal({root & "/item1.txt", root, "http://creations.example"}, File.ReadAllLines(handed).OrderByDescending(Function(l) l.Length))
+                       Assert.Equal(0, boxes)
+                       Assert.True(main.Visible)
+                   End Sub)
+        Finally
+            Environment.SetEnvironmentVariable("PATH", systemPath)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub DeleteRemovesTheFileAndItsRowAndAFailedDeleteKeepsTheRow()
         Ui.Run(Sub()
@@ -103,14 +146,14 @@ Public Class ResultListTests
                    Assert.False(Directory.Exists(Path.Combine(root, "itemdir")))
                    Assert.Null(Row(main, "itemdir"))
                    Dim locked = Path.Combine(root, "item2.txt")
-                   Process.Start("chattr", "+i """ & locked & """").WaitForExit()
+                   Diagnostics.Process.Start("chattr", "+i """ & locked & """").WaitForExit()
                    Try
                        SelectRow(main, "item2.txt")
                        Assert.ThrowsAny(Of Exception)(Sub() main.MenuXDel.PerformClick())
                        Assert.True(File.Exists(locked))
                        Assert.NotNull(Row(main, "item2.txt"))
                    Finally
-                       Process.Start("chattr", "-i """ & locked & """").WaitForExit()
+                       Diagnostics.Process.Start("chattr", "-i """ & locked & """").WaitForExit()
                    End Try
                End Sub)
     End Sub

@@ -43,20 +43,22 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub AboutBoxShowsTitleVersionAndCopyright()
+    Public Sub AboutBoxShowsTitleVersionCopyrightAndMemory()
         Ui.Run(Sub()
                    Dim main = Ui.StartProgram()
-                   Dim title As String = "", version As String = "", copyright As String = ""
+                   Dim title As String = "", version As String = "", copyright As String = "", memory As String = ""
                    Ui.OnDialog(Of SollaTec.fAbout)(Sub(about)
                                                        title = about.lpname.Text
                                                        version = about.lversion.Text
                                                        copyright = about.lcopyr.Text
+                                                       memory = about.lmem.Text
                                                        about.bclose.PerformClick()
                                                    End Sub)
                    main.SearchToolStripMenuItem1.PerformClick()
                    Assert.Equal(": Alrotro PathFinder", title)
                    Assert.Equal(": 1.0.0.0", version)
                    Assert.Equal("© 2009-2010. J. Doe. All rights reserved", copyright)
+                   Assert.Matches("^: [0-9.,]+ (KB|MB|GB)$", memory)
                End Sub)
     End Sub
 End Class

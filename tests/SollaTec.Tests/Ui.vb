@@ -6,7 +6,8 @@ Imports SollaTec.My
 
 ''' <summary>
 ''' Runs every test on one STA thread, as the program runs on one: Mono hands the results of
-''' background work to the first thread that made a form. Between tests the program's forms, its
+''' background work to the first thread that made a form. Visual styles are on, as the program
+''' turns them on, so the result list shows its groups. Between tests the program's forms, its
 ''' My.Forms default instances and the tests' dialog timers are thrown away.
 ''' </summary>
 Friend Module Ui
@@ -25,6 +26,7 @@ Friend Module Ui
         MySettings.Default.wizard = False
         If uiThread Is Nothing Then
             uiThread = New Thread(Sub()
+                                      Windows.Forms.Application.EnableVisualStyles()
                                       SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
                                       For Each task As Action In work.GetConsumingEnumerable()
                                           task()
