@@ -74,7 +74,7 @@ Public Class RenameD
                 ' Count minus one is the index of the icon just added.
                 item2 = New ListViewItem(test.Text & texten.Text, fMain.ximg - 1, groupf)
                 item2.SubItems.Add(tparent.Text)
-                Dim fsize As Integer
+                Dim fsize As Long
                 fsize = My.Computer.FileSystem.GetFileInfo(tparent.Text & "\" & test.Text & texten.Text).Length
                 ' The division keeps a fraction, so 1536 bytes shows as 1.536KB.
                 item2.SubItems.Add(fsize / 1000 & "KB")

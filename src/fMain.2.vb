@@ -67,7 +67,7 @@ Partial Public Class fMain
 
             Try
                 If chkfold.Checked = True Then
-                    For Each foundfile In My.Computer.FileSystem.GetDirectories(tfolder.Text, FileIO.SearchOption.SearchAllSubDirectories, "*" & tfile.Text & "*")
+                    For Each foundfile In GetReadable(tfolder.Text, False, "*" & tfile.Text & "*")
                         gf = foundfile
                         gfolder = My.Computer.FileSystem.GetParentPath(gf)
                         ' Strips the parent path and its separator to leave the bare name. For
@@ -95,7 +95,7 @@ Partial Public Class fMain
 
                 End If
 
-                For Each foundfile In My.Computer.FileSystem.GetFiles(tfolder.Text, FileIO.SearchOption.SearchAllSubDirectories, "*" & tfile.Text & "*")
+                For Each foundfile In GetReadable(tfolder.Text, True, "*" & tfile.Text & "*")
                     gf2 = foundfile
                     gfolder = My.Computer.FileSystem.GetParentPath(gf2)
                     gfold = gf2.Remove(0, gfolder.Length + 1)
@@ -156,6 +156,31 @@ Partial Public Class fMain
 
 
     End Sub
+
+    ''' <summary>
+    ''' Lists what My.Computer.FileSystem lists with SearchAllSubDirectories: the files, or else the
+    ''' folders, that match the pattern in the folder and in every folder below it. A folder that
+    ''' cannot be read is named in the access denied notice and skipped, so the folders beside it
+    ''' are still listed.
+    ''' </summary>
+    Friend Function GetReadable(ByVal folder As String, ByVal files As Boolean, ByVal pattern As String) As List(Of String)
+        Dim found As New List(Of String)
+        Try
+            If files = True Then
+                found.AddRange(My.Computer.FileSystem.GetFiles(folder, FileIO.SearchOption.SearchTopLevelOnly, pattern))
+            Else
+                found.AddRange(My.Computer.FileSystem.GetDirectories(folder, FileIO.SearchOption.SearchTopLevelOnly, pattern))
+            End If
+            For Each subfolder In My.Computer.FileSystem.GetDirectories(folder)
+                found.AddRange(GetReadable(subfolder, files, pattern))
+            Next
+        Catch ex As UnauthorizedAccessException
+            ' The notice shows the folder from the status text, after "Scanning in ".
+            status.lstatus.Text = "Scanning in " & folder
+            fDenied.ShowDialog()
+        End Try
+        Return found
+    End Function
 
 
     Friend Sub FMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

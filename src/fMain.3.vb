@@ -24,7 +24,7 @@ Partial Public Class fMain
         If chkfold.Checked = True Then
             Try
                 ' Only the top level is scanned here. Subfolders come from the ListF loop below
-                ' with SearchAllSubDirectories. An empty search text gives "**", which matches
+                ' through GetReadable. An empty search text gives "**", which matches
                 ' every name.
                 For Each path In My.Computer.FileSystem.GetDirectories(tfolder.Text, FileIO.SearchOption.SearchTopLevelOnly, "*" & tfile.Text & "*")
                     Dim p As String = path
@@ -130,7 +130,7 @@ Partial Public Class fMain
                 imageListSmall.Images.Add(fileicon.ToBitmap)
                 imageListLarge.Images.Add(fileicon.ToBitmap)
                 Try
-                    For Each path In My.Computer.FileSystem.GetDirectories(tfolder.Text & scann, FileIO.SearchOption.SearchAllSubDirectories, "*" & tfile.Text & "*")
+                    For Each path In GetReadable(tfolder.Text & scann, False, "*" & tfile.Text & "*")
                         Dim parent As String = My.Computer.FileSystem.GetParentPath(path)
                         ' The display name is the path minus its parent and one separator. For
                         ' example, "C:\Users\Docs" with parent "C:\Users" (8 characters) loses 9
@@ -166,7 +166,7 @@ Partial Public Class fMain
                 End Try
             End If
             Try
-                For Each filepath In My.Computer.FileSystem.GetFiles(tfolder.Text & scann, FileIO.SearchOption.SearchAllSubDirectories, "*" & tfile.Text & "*")
+                For Each filepath In GetReadable(tfolder.Text & scann, True, "*" & tfile.Text & "*")
                     Dim parent As String = My.Computer.FileSystem.GetParentPath(filepath)
                     Dim mypath As String = filepath.Remove(0, parent.Length + 1)
                     Dim flength As Long = My.Computer.FileSystem.GetFileInfo(filepath).Length

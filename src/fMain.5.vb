@@ -101,7 +101,7 @@ Partial Public Class fMain
                     status.lstatus.Text = "Scanning in " & tfolder.Text & item & "    for " & exmusic & " files"
                     status.ShowDialog()
                     Try
-                        For Each ele As String In My.Computer.FileSystem.GetFiles(tfolder.Text & item, FileIO.SearchOption.SearchAllSubDirectories, FileMusic)
+                        For Each ele As String In GetReadable(tfolder.Text & item, True, FileMusic)
                             ' The displayed name is the path minus its parent folder and one
                             ' separator. The parent folder goes into the second column.
                             Dim ExOut As String = My.Computer.FileSystem.GetParentPath(ele)
@@ -169,7 +169,7 @@ Partial Public Class fMain
                     status.lstatus.Text = "Scanning in " & tfolder.Text & item & "    for " & exDIOs & " files"
                     status.ShowDialog()
                     Try
-                        For Each ele As String In My.Computer.FileSystem.GetFiles(tfolder.Text & item, FileIO.SearchOption.SearchAllSubDirectories, FileVDO)
+                        For Each ele As String In GetReadable(tfolder.Text & item, True, FileVDO)
                             Dim ExOut As String = My.Computer.FileSystem.GetParentPath(ele)
                             Dim VDO As String = ele.Remove(0, ExOut.Length + 1)
                             Dim Langth As Long = My.Computer.FileSystem.GetFileInfo(ele).Length
@@ -233,7 +233,7 @@ Partial Public Class fMain
                     status.lstatus.Text = "Scanning in " & tfolder.Text & item & "    for " & exPic & " files"
                     status.ShowDialog()
                     Try
-                        For Each ele As String In My.Computer.FileSystem.GetFiles(tfolder.Text & item, FileIO.SearchOption.SearchAllSubDirectories, FilePic)
+                        For Each ele As String In GetReadable(tfolder.Text & item, True, FilePic)
                             Dim ExOut As String = My.Computer.FileSystem.GetParentPath(ele)
                             Dim Pic As String = ele.Remove(0, ExOut.Length + 1)
                             Dim Langth As Long = My.Computer.FileSystem.GetFileInfo(ele).Length

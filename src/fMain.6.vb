@@ -44,7 +44,7 @@ Partial Public Class fMain
 
             Try
 
-                For Each FilePath In My.Computer.FileSystem.GetFiles(tfolder.Text, FileIO.SearchOption.SearchAllSubDirectories)
+                For Each FilePath In GetReadable(tfolder.Text, True, "*")
                     Dim ext As String = My.Computer.FileSystem.GetFileInfo(FilePath).Extension.ToLower
 
                     ' These extensions fall into the empty Then branch and are never read. The
@@ -191,12 +191,13 @@ Partial Public Class fMain
             ' Entries are names relative to tfolder.Text, e.g. "C:\" & "Windows". An empty entry
             ' makes folderDir the search folder itself.
             Dim folderDir As String = tfolder.Text & folder
-            ' Errors are caught per folder. A failure anywhere in one folder's tree ends only that
-            ' folder, and the loop goes on with the next entry.
+            ' Errors are caught per folder. A folder below that cannot be read is skipped, and any
+            ' other failure in one folder's tree ends only that folder; the loop goes on with the
+            ' next entry.
             Try
                 Dim filext As String
                 Dim filecon As String
-                For Each FilePath In My.Computer.FileSystem.GetFiles(folderDir, FileIO.SearchOption.SearchAllSubDirectories)
+                For Each FilePath In GetReadable(folderDir, True, "*")
                     filext = My.Computer.FileSystem.GetFileInfo(FilePath).Extension.ToLower
 
                     If filext = ".mp3" Or filext = ".wav" Or filext = ".wma" Or filext = ".mp4" Or filext = ".au" Or filext = ".mpg" Or _

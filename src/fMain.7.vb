@@ -34,7 +34,7 @@ Partial Public Class fMain
                             Dim newparent As String = tfolder.Text
                             newparent = newparent.Remove(2, 1)
                             Dim filename As String = foundFile.Remove(0, newparent.Length + 1)
-                            Dim filebytes As Integer = My.Computer.FileSystem.GetFileInfo(foundFile).Length
+                            Dim filebytes As Long = My.Computer.FileSystem.GetFileInfo(foundFile).Length
                             status.lstatus.Text = "Scanning in " & newparent & "    for " & itm & " files"
                             fileicon = Icon.ExtractAssociatedIcon(foundFile)
                             sys.Image = fileicon.ToBitmap()
@@ -65,11 +65,10 @@ Partial Public Class fMain
                     status.lstatus.Text = "Scanning in " & tfolder.Text & itm2 & "    for " & itm & " files"
                     status.ShowDialog()
                     Try
-                        For Each foundFile As String In My.Computer.FileSystem.GetFiles(tfolder.Text & itm2, _
-                                   FileIO.SearchOption.SearchAllSubDirectories, search)
+                        For Each foundFile As String In GetReadable(tfolder.Text & itm2, True, search)
                             Dim parentF As String = My.Computer.FileSystem.GetParentPath(foundFile)
                             Dim filename As String = foundFile.Remove(0, parentF.Length + 1)
-                            Dim filebytes As Integer = My.Computer.FileSystem.GetFileInfo(foundFile).Length
+                            Dim filebytes As Long = My.Computer.FileSystem.GetFileInfo(foundFile).Length
                             status.lstatus.Text = "Scanning in " & parentF & "    for " & itm & " files"
                             fileicon = Icon.ExtractAssociatedIcon(foundFile)
                             sys.Image = fileicon.ToBitmap()

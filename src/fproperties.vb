@@ -53,7 +53,7 @@ Public Class fproperties
             ListB.Items.Add(selected)
             ' ListB must list the folder and all its subfolders before the worker starts, since
             ' the worker reads its items.
-            For Each d As String In My.Computer.FileSystem.GetDirectories(selected, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories)
+            For Each d As String In fMain.GetReadable(selected, False, "*")
                 ListB.Items.Add(d)
             Next
             BackgroundSearch.CancelAsync()
@@ -126,7 +126,8 @@ Public Class fproperties
     Private Sub BackgroundSearch_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundSearch.DoWork
         sizef = False
         xlength = 0
-        lffsize.ForeColor = Color.DarkGreen
+        ' The label belongs to the dialog's thread, so its colour is set there.
+        lffsize.Invoke(New MethodInvoker(Sub() lffsize.ForeColor = Color.DarkGreen))
         For Each i As String In ListB.Items
             If My.Computer.FileSystem.FileExists(i) Then
                 xlength += My.Computer.FileSystem.GetFileInfo(i).Length
@@ -193,22 +194,17 @@ Public Class fproperties
 
 
     ''' <summary>
-    ''' Only one attribute is written, with Hidden taking priority over Read Only and System.
-    ''' SetAttr replaces all attributes with that value, so the others are cleared.
+    ''' Every ticked attribute is written. SetAttr replaces all attributes with that value, so
+    ''' Archive is carried over as it was, and the unticked ones are cleared.
     ''' </summary>
     Private Sub Bsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bsave.Click
         If Me.Gattributes.Visible = True Then
             Dim xfile As String = selected
-            Dim regul = GetAttr(xfile)
-            If Me.ChkHidden.CheckState = CheckState.Checked Then
-                SetAttr(xfile, vbHidden)
-            ElseIf Me.chkReadOnly.CheckState = CheckState.Checked Then
-                SetAttr(xfile, vbReadOnly)
-            ElseIf Me.chkSystem.CheckState = CheckState.Checked Then
-                SetAttr(xfile, vbSystem)
-            Else
-                SetAttr(xfile, vbNormal)
-            End If
+            Dim regul = GetAttr(xfile) And vbArchive
+            If Me.ChkHidden.CheckState = CheckState.Checked Then regul = regul Or vbHidden
+            If Me.chkReadOnly.CheckState = CheckState.Checked Then regul = regul Or vbReadOnly
+            If Me.chkSystem.CheckState = CheckState.Checked Then regul = regul Or vbSystem
+            SetAttr(xfile, regul)
         End If
         Me.Close()
     End Sub

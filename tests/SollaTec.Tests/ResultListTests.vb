@@ -184,6 +184,10 @@ Public Class ResultListTests
                    Assert.Equal("abc", File.ReadAllText(Path.Combine(root, "renamed.txt")))
                    Assert.NotNull(Row(main, "item2.txt"))
                    Assert.NotNull(Row(main, "newdir"))
+                   Ui.SparseFile(Path.Combine(root, "itembig.bin"), 3000000000)
+                   Ui.Search(main, root, "item")
+                   rename("itembig.bin", "bigger")
+                   Assert.Equal({"bigger.bin", "3000000KB"}, {Row(main, "bigger.bin").Text, Row(main, "bigger.bin").SubItems(2).Text})
                End Sub)
     End Sub
 
@@ -196,6 +200,7 @@ Public Class ResultListTests
                    SelectRow(main, "item2.txt")
                    Ui.OnDialog(Of SollaTec.fproperties)(Sub(dialog)
                                                             shown = {dialog.lName.Text, dialog.Lpath.Text, dialog.lffsize.Text, dialog.lfilemodfy.Text}
+                                                            dialog.ChkHidden.Checked = True
                                                             dialog.chkReadOnly.Checked = True
                                                             dialog.Bsave.PerformClick()
                                                         End Sub)
@@ -204,12 +209,16 @@ Public Class ResultListTests
                    Assert.Equal({"item2.txt", root, "6 B", File.GetLastWriteTime(item2).ToString()}, shown)
                    Assert.True(File.GetAttributes(item2).HasFlag(FileAttributes.ReadOnly))
                    SelectRow(main, "itemdir")
+                   Directory.CreateDirectory(Path.Combine(root, "itemdir", "locked"))
+                   Ui.Deny(Path.Combine(root, "itemdir", "locked"))
+                   Control.CheckForIllegalCrossThreadCalls = True
                    Ui.OnDialog(Of SollaTec.fproperties)(Sub(dialog)
                                                             Ui.WaitFor(Function() Not dialog.tupdate.Enabled)
                                                             shown = {dialog.lName.Text, dialog.lffsize.Text}
                                                             dialog.Bclose.PerformClick()
                                                         End Sub)
                    main.MenuProp.PerformClick()
+                   Control.CheckForIllegalCrossThreadCalls = False
                    Assert.Equal({"itemdir", "1.953 KB"}, shown)
                End Sub)
     End Sub

@@ -66,11 +66,35 @@ Public Class SearchTests
     <Fact>
     Public Sub ProgramSearchFindsFilesByTheProgramExtensions()
         Dim root = Folder("tool.exe", "lib/helper.dll", "setup.ini", "readme.txt")
+        Ui.SparseFile(Path.Combine(root, "lib", "huge.exe"), 3000000000)
         Ui.Run(Sub()
                    Dim main = Ui.StartProgram()
                    main.Rbprograms.Checked = True
                    Ui.Search(main, root, "")
-                   Assert.Equal({"Program Files:helper.dll", "Program Files:setup.ini", "Program Files:tool.exe"}, Listed(main))
+                   Assert.Equal({"Program Files:helper.dll", "Program Files:huge.exe", "Program Files:setup.ini", "Program Files:tool.exe"}, Listed(main))
+                   Assert.Equal("3000000KB", main.ListB.Items.Cast(Of ListViewItem).Single(Function(i) i.Text = "huge.exe").SubItems(2).Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EachSearchSkipsAFolderThatCannotBeReadAndListsTheFoldersBesideIt()
+        Dim root = Folder("in/report.txt", "in/report.mp3", "in/report.exe", "in/reports/x.txt", "locked/report.txt")
+        Ui.Run(Sub()
+                   Dim main = Ui.StartProgram()
+                   Ui.Deny(Path.Combine(root, "locked"))
+                   Ui.Search(main, root, "report")
+                   Assert.Equal({"Files:report.exe", "Files:report.mp3", "Files:report.txt", "Folders:reports"}, Listed(main))
+                   Ui.OnDialog(Of SollaTec.fmemory)(Sub(warning) warning.Bsave.PerformClick())
+                   main.chkread.Checked = True
+                   Ui.Search(main, root, "needle")
+                   Assert.Equal({"Files wich has matching contents:report.txt", "Files wich has matching contents:x.txt"}, Listed(main))
+                   main.chkread.Checked = False
+                   main.rbmedia.Checked = True
+                   Ui.Search(main, root, "report")
+                   Assert.Equal({"Music Files:report.mp3"}, Listed(main))
+                   main.Rbprograms.Checked = True
+                   Ui.Search(main, root, "report")
+                   Assert.Equal({"Program Files:report.exe"}, Listed(main))
                End Sub)
     End Sub
 

@@ -16,6 +16,22 @@ Friend Module Ui
     Private ReadOnly timers As New List(Of Windows.Forms.Timer)
     Private ReadOnly work As New Concurrent.BlockingCollection(Of Action)
     Private uiThread As Thread
+    Private rights As CapabilityData()
+
+    Private Structure CapabilityHeader
+        Public Version As Integer
+        Public Pid As Integer
+    End Structure
+
+    Private Structure CapabilityData
+        Public Effective As Integer
+        Public Permitted As Integer
+        Public Inheritable As Integer
+    End Structure
+
+    Private Declare Function capget Lib "libc" (ByRef header As CapabilityHeader, <Runtime.InteropServices.In, Runtime.InteropServices.Out> ByVal data As CapabilityData()) As Integer
+    Private Declare Function capset Lib "libc" (ByRef header As CapabilityHeader, ByVal data As CapabilityData()) As Integer
+    Private Declare Function chmod Lib "libc" (ByVal path As String, ByVal mode As Integer) As Integer
 
     ''' <summary>
     ''' Runs the steps from default settings, with the status messages and the wizard off.
@@ -44,6 +60,8 @@ Friend Module Ui
                      Catch ex As Exception
                          failure = ex
                      Finally
+                         If rights IsNot Nothing Then capset(New CapabilityHeader With {.Version = &H20080522}, rights)
+                         rights = Nothing
                          ThrowAwayForms()
                          done.Set()
                      End Try
@@ -160,6 +178,30 @@ Friend Module Ui
         main.tfile.Text = phrase
         main.bcheck.PerformClick()
         WaitFor(Function() main.Text = "Alrotro PathFinder" AndAlso Not main.tstart.Enabled)
+    End Sub
+
+    ''' <summary>
+    ''' Takes every right on the folder away, and on this thread takes away root's power to read
+    ''' past them (CAP_DAC_OVERRIDE, CAP_DAC_READ_SEARCH) until the test ends, so the folder cannot
+    ''' be read, as for a user without rights to it.
+    ''' </summary>
+    Friend Sub Deny(ByVal folder As String)
+        chmod(folder, 0)
+        Dim header As New CapabilityHeader With {.Version = &H20080522}
+        rights = New CapabilityData(1) {}
+        capget(header, rights)
+        Dim fewer As CapabilityData() = CType(rights.Clone(), CapabilityData())
+        fewer(0).Effective = fewer(0).Effective And Not 6
+        capset(header, fewer)
+    End Sub
+
+    ''' <summary>
+    ''' A file of the given size that takes no room on the disk.
+    ''' </summary>
+    Friend Sub SparseFile(ByVal file As String, ByVal size As Long)
+        Using stream As FileStream = IO.File.Create(file)
+            stream.SetLength(size)
+        End Using
     End Sub
 
     ''' <summary>
