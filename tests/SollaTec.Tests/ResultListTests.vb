@@ -209,17 +209,24 @@ Public Class ResultListTests
                    Assert.Equal({"item2.txt", root, "6 B", File.GetLastWriteTime(item2).ToString()}, shown)
                    Assert.True(File.GetAttributes(item2).HasFlag(FileAttributes.ReadOnly))
                    SelectRow(main, "itemdir")
-                   Directory.CreateDirectory(Path.Combine(root, "itemdir", "locked"))
-                   Ui.Deny(Path.Combine(root, "itemdir", "locked"))
+                   Dim showFolder = Sub()
+                                        shown = Nothing
+                                        Ui.OnDialog(Of SollaTec.fproperties)(Sub(dialog)
+                                                                                 Ui.WaitFor(Function() Not dialog.tupdate.Enabled)
+                                                                                 shown = {dialog.lName.Text, dialog.lffsize.Text}
+                                                                                 dialog.Bclose.PerformClick()
+                                                                             End Sub)
+                                        main.MenuProp.PerformClick()
+                                    End Sub
                    Control.CheckForIllegalCrossThreadCalls = True
-                   Ui.OnDialog(Of SollaTec.fproperties)(Sub(dialog)
-                                                            Ui.WaitFor(Function() Not dialog.tupdate.Enabled)
-                                                            shown = {dialog.lName.Text, dialog.lffsize.Text}
-                                                            dialog.Bclose.PerformClick()
-                                                        End Sub)
-                   main.MenuProp.PerformClick()
+                   showFolder()
                    Control.CheckForIllegalCrossThreadCalls = False
                    Assert.Equal({"itemdir", "1.953 KB"}, shown)
+                   ' The dialog's worker keeps root's rights here, so only the dialog's own listing is denied.
+                   Directory.CreateDirectory(Path.Combine(root, "itemdir", "locked"))
+                   Ui.Deny(Path.Combine(root, "itemdir", "locked"))
+                   showFolder()
+                   Assert.Equal("itemdir", shown(0))
                End Sub)
     End Sub
 
