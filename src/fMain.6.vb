@@ -55,7 +55,13 @@ Partial Public Class fMain
                      ext = ".psd" Or ext = ".cab" Or ext = ".zip" Or ext = ".msi" Or ext = ".bin" Or ext = ".nrg" Or ext = ".iso" Then
                     Else
 
-                        Dim filecon = My.Computer.FileSystem.ReadAllText(FilePath).ToLower
+                        Dim filecon = ""
+                        ' A file that cannot be read (no rights, or in use) is passed over.
+                        Try
+                            filecon = My.Computer.FileSystem.ReadAllText(FilePath).ToLower
+                        Catch ex As UnauthorizedAccessException
+                        Catch ex As IO.IOException
+                        End Try
                         ' Both sides are lowered, so matching ignores case. An empty search text
                         ' matches every file that is read.
                         If filecon.Contains(tfile.Text.ToLower) Then
@@ -147,7 +153,13 @@ Partial Public Class fMain
 
             ' Top-level files are read without the extension filter used for the subfolders.
             For Each FilePath In My.Computer.FileSystem.GetFiles(tfolder.Text, FileIO.SearchOption.SearchTopLevelOnly)
-                Dim filecon As String = My.Computer.FileSystem.ReadAllText(FilePath).ToLower
+                Dim filecon As String = ""
+                ' A file that cannot be read (no rights, or in use) is passed over.
+                Try
+                    filecon = My.Computer.FileSystem.ReadAllText(FilePath).ToLower
+                Catch ex As UnauthorizedAccessException
+                Catch ex As IO.IOException
+                End Try
                 status.lstatus.Text = "Scanning in content of " & FilePath
                 status.ShowDialog()
                 If filecon.Contains(tfile.Text.ToLower) Then
@@ -205,7 +217,13 @@ Partial Public Class fMain
                     filext = ".png" Or filext = ".gif" Or filext = ".exe" Or filext = ".dll" Or filext = ".ico" Or filext = ".flp" Or _
                      filext = ".psd" Or filext = ".cab" Or filext = ".zip" Or filext = ".msi" Or filext = ".bin" Or filext = ".nrg" Or filext = ".iso" Or filext = ".sys" Then
                     Else
-                        filecon = My.Computer.FileSystem.ReadAllText(FilePath).ToLower
+                        filecon = ""
+                        ' A file that cannot be read (no rights, or in use) is passed over.
+                        Try
+                            filecon = My.Computer.FileSystem.ReadAllText(FilePath).ToLower
+                        Catch ex As UnauthorizedAccessException
+                        Catch ex As IO.IOException
+                        End Try
                         If filecon.Contains(tfile.Text.ToLower) Then
                             Dim FileLocation As String
                             Dim filediv As String

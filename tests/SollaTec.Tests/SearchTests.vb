@@ -77,11 +77,12 @@ Public Class SearchTests
     End Sub
 
     <Fact>
-    Public Sub EachSearchSkipsAFolderThatCannotBeReadAndListsTheFoldersBesideIt()
-        Dim root = Folder("in/report.txt", "in/report.mp3", "in/report.exe", "in/reports/x.txt", "locked/report.txt")
+    Public Sub EachSearchSkipsWhatCannotBeReadAndListsTheRest()
+        Dim root = Folder("notes.txt", "in/report.txt", "in/report.mp3", "in/report.exe", "in/reports/x.txt", "locked/report.txt")
         Ui.Run(Sub()
                    Dim main = Ui.StartProgram()
                    Ui.Deny(Path.Combine(root, "locked"))
+                   Ui.Deny(Path.Combine(root, "notes.txt"))
                    Ui.Search(main, root, "report")
                    Assert.Equal({"Files:report.exe", "Files:report.mp3", "Files:report.txt", "Folders:reports"}, Listed(main))
                    Ui.OnDialog(Of SollaTec.fmemory)(Sub(warning) warning.Bsave.PerformClick())

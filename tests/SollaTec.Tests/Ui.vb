@@ -181,12 +181,13 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
-    ''' Takes every right on the folder away, and on this thread takes away root's power to read
-    ''' past them (CAP_DAC_OVERRIDE, CAP_DAC_READ_SEARCH) until the test ends, so the folder cannot
-    ''' be read, as for a user without rights to it.
+    ''' Takes every right on the file or folder away, and on this thread takes away root's power to
+    ''' read past them (CAP_DAC_OVERRIDE, CAP_DAC_READ_SEARCH) until the test ends, so it cannot be
+    ''' read, as for a user without rights to it.
     ''' </summary>
-    Friend Sub Deny(ByVal folder As String)
-        chmod(folder, 0)
+    Friend Sub Deny(ByVal item As String)
+        chmod(item, 0)
+        If rights IsNot Nothing Then Return
         Dim header As New CapabilityHeader With {.Version = &H20080522}
         rights = New CapabilityData(1) {}
         capget(header, rights)
