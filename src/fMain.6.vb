@@ -55,13 +55,7 @@ Partial Public Class fMain
                      ext = ".psd" Or ext = ".cab" Or ext = ".zip" Or ext = ".msi" Or ext = ".bin" Or ext = ".nrg" Or ext = ".iso" Then
                     Else
 
-                        Dim filecon = ""
-                        ' A file that cannot be read (no rights, or in use) is passed over.
-                        Try
-                            filecon = My.Computer.FileSystem.ReadAllText(FilePath).ToLower
-                        Catch ex As UnauthorizedAccessException
-                        Catch ex As IO.IOException
-                        End Try
+                        Dim filecon = ReadableText(FilePath)
                         ' Both sides are lowered, so matching ignores case. An empty search text
                         ' matches every file that is read.
                         If filecon.Contains(tfile.Text.ToLower) Then
@@ -153,13 +147,7 @@ Partial Public Class fMain
 
             ' Top-level files are read without the extension filter used for the subfolders.
             For Each FilePath In My.Computer.FileSystem.GetFiles(tfolder.Text, FileIO.SearchOption.SearchTopLevelOnly)
-                Dim filecon As String = ""
-                ' A file that cannot be read (no rights, or in use) is passed over.
-                Try
-                    filecon = My.Computer.FileSystem.ReadAllText(FilePath).ToLower
-                Catch ex As UnauthorizedAccessException
-                Catch ex As IO.IOException
-                End Try
+                Dim filecon As String = ReadableText(FilePath)
                 status.lstatus.Text = "Scanning in content of " & FilePath
                 status.ShowDialog()
                 If filecon.Contains(tfile.Text.ToLower) Then
@@ -217,13 +205,7 @@ Partial Public Class fMain
                     filext = ".png" Or filext = ".gif" Or filext = ".exe" Or filext = ".dll" Or filext = ".ico" Or filext = ".flp" Or _
                      filext = ".psd" Or filext = ".cab" Or filext = ".zip" Or filext = ".msi" Or filext = ".bin" Or filext = ".nrg" Or filext = ".iso" Or filext = ".sys" Then
                     Else
-                        filecon = ""
-                        ' A file that cannot be read (no rights, or in use) is passed over.
-                        Try
-                            filecon = My.Computer.FileSystem.ReadAllText(FilePath).ToLower
-                        Catch ex As UnauthorizedAccessException
-                        Catch ex As IO.IOException
-                        End Try
+                        filecon = ReadableText(FilePath)
                         If filecon.Contains(tfile.Text.ToLower) Then
                             Dim FileLocation As String
                             Dim filediv As String
@@ -281,6 +263,19 @@ Partial Public Class fMain
 
     End Sub
 
+
+    ''' <summary>
+    ''' The file's text in lower case. A file that cannot be read (no rights, or in use) gives "",
+    ''' so the content search passes over it.
+    ''' </summary>
+    Private Function ReadableText(ByVal file As String) As String
+        Try
+            Return My.Computer.FileSystem.ReadAllText(file).ToLower
+        Catch ex As UnauthorizedAccessException
+        Catch ex As IO.IOException
+        End Try
+        Return ""
+    End Function
 
     Friend Sub bProEvery_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bProEvery.Click
         Dim allDrives() As System.IO.DriveInfo = System.IO.DriveInfo.GetDrives()
