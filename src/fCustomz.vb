@@ -157,9 +157,9 @@ Public Class fCustomz
             ext = ext.Trim("."c)
             Dim index As Integer = ListMusic.SelectedIndex
             ' Inserting first keeps the edited entry at the old position. The old value, now just
-            ' after it, is then removed by value, which deletes the first equal entry in the list.
+            ' after it, is then removed by its position, so an equal entry elsewhere stays.
             ListMusic.Items.Insert(index, "." & ext)
-            ListMusic.Items.Remove(ListMusic.Items(index + 1))
+            ListMusic.Items.RemoveAt(index + 1)
         End If
     End Sub
 
@@ -194,7 +194,7 @@ Public Class fCustomz
             ext = ext.Trim("."c)
             Dim index As Integer = ListVideo.SelectedIndex
             ListVideo.Items.Insert(index, "." & ext)
-            ListVideo.Items.Remove(ListVideo.Items(index + 1))
+            ListVideo.Items.RemoveAt(index + 1)
         End If
     End Sub
 
@@ -233,7 +233,7 @@ Public Class fCustomz
             ext = ext.Trim("."c)
             Dim index As Integer = ListImage.SelectedIndex
             ListImage.Items.Insert(index, "." & ext)
-            ListImage.Items.Remove(ListImage.Items(index + 1))
+            ListImage.Items.RemoveAt(index + 1)
         End If
     End Sub
 
@@ -273,7 +273,7 @@ Public Class fCustomz
             ext = ext.Trim("."c)
             Dim index As Integer = ListSys.SelectedIndex
             ListSys.Items.Insert(index, "." & ext)
-            ListSys.Items.Remove(ListSys.Items(index + 1))
+            ListSys.Items.RemoveAt(index + 1)
         End If
     End Sub
 
