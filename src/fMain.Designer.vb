@@ -46,7 +46,7 @@ Partial Class fMain
         Me.MenuProp = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
         Me.MenuSepe = New System.Windows.Forms.ToolStripMenuItem()
-        Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CustomizeToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem12 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator()
         Me.pfinish = New System.Windows.Forms.Panel()
@@ -113,7 +113,7 @@ Partial Class fMain
         Me.rbnormal = New System.Windows.Forms.RadioButton()
         Me.chkread = New System.Windows.Forms.CheckBox()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.FileToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ResultToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.NewToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem13 = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpenToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
@@ -126,25 +126,25 @@ Partial Class fMain
         Me.ToolStripMenuItem16 = New System.Windows.Forms.ToolStripMenuItem()
         Me.toolStripSeparator11 = New System.Windows.Forms.ToolStripSeparator()
         Me.ExitToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EditToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.StyleToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.mLarge = New System.Windows.Forms.ToolStripMenuItem()
         Me.mSmall = New System.Windows.Forms.ToolStripMenuItem()
         Me.mTile = New System.Windows.Forms.ToolStripMenuItem()
         Me.mList = New System.Windows.Forms.ToolStripMenuItem()
         Me.mDetails = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CustomizeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.OptionsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ArrangeToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AToZToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ZToAToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NoneToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HelpToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OtherToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem18 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem17 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.IndexToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SettingsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.toolStripSeparator14 = New System.Windows.Forms.ToolStripSeparator()
         Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SearchToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ResultToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -157,22 +157,22 @@ Partial Class fMain
         Me.ToolStripMenuItem7 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ViewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.StyleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.mLarge55 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Msmall55 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Mtiles55 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Mlist55 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Mdetails55 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ArrangeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.maz = New System.Windows.Forms.ToolStripMenuItem()
         Me.mza = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnone = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.IndexToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ContentsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OtherToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CustomizeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.toolStripSeparator8 = New System.Windows.Forms.ToolStripSeparator()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SearchToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FolderSaveD = New System.Windows.Forms.FolderBrowserDialog()
         Me.Plist = New System.Windows.Forms.Panel()
         Me.Bcheckall = New System.Windows.Forms.Button()
@@ -316,7 +316,7 @@ Partial Class fMain
         'ItemMenu
         '
         Me.ItemMenu.BackColor = System.Drawing.Color.FloralWhite
-        Me.ItemMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExecuteItemToolStripMenuItem, Me.OpenContainingFolderToolStripMenuItem, Me.ToolStripSeparator1, Me.ToolStripMenuItem1, Me.ToolStripMenuItem8, Me.ToolStripMenuItem2, Me.ToolStripSeparator2, Me.ToolStripMenuItem9, Me.ToolStripMenuItem10, Me.ToolStripMenuItem11, Me.ToolStripSeparator6, Me.MenuDel, Me.MenuXDel, Me.MenuRename, Me.MenuProp, Me.ToolStripSeparator3, Me.MenuSepe, Me.OptionsToolStripMenuItem, Me.ToolStripMenuItem12, Me.ToolStripSeparator7})
+        Me.ItemMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExecuteItemToolStripMenuItem, Me.OpenContainingFolderToolStripMenuItem, Me.ToolStripSeparator1, Me.ToolStripMenuItem1, Me.ToolStripMenuItem8, Me.ToolStripMenuItem2, Me.ToolStripSeparator2, Me.ToolStripMenuItem9, Me.ToolStripMenuItem10, Me.ToolStripMenuItem11, Me.ToolStripSeparator6, Me.MenuDel, Me.MenuXDel, Me.MenuRename, Me.MenuProp, Me.ToolStripSeparator3, Me.MenuSepe, Me.CustomizeToolStripMenuItem1, Me.ToolStripMenuItem12, Me.ToolStripSeparator7})
         Me.ItemMenu.Name = "ItemMenu"
         Me.ItemMenu.ShowImageMargin = False
         Me.ItemMenu.Size = New System.Drawing.Size(234, 364)
@@ -514,12 +514,12 @@ Partial Class fMain
         Me.MenuSepe.Text = "New search"
         Me.MenuSepe.Visible = False
         '
-        'OptionsToolStripMenuItem
+        'CustomizeToolStripMenuItem1
         '
-        Me.OptionsToolStripMenuItem.ForeColor = System.Drawing.Color.Black
-        Me.OptionsToolStripMenuItem.Name = "OptionsToolStripMenuItem"
-        Me.OptionsToolStripMenuItem.Size = New System.Drawing.Size(233, 22)
-        Me.OptionsToolStripMenuItem.Text = "&Customize..."
+        Me.CustomizeToolStripMenuItem1.ForeColor = System.Drawing.Color.Black
+        Me.CustomizeToolStripMenuItem1.Name = "CustomizeToolStripMenuItem1"
+        Me.CustomizeToolStripMenuItem1.Size = New System.Drawing.Size(233, 22)
+        Me.CustomizeToolStripMenuItem1.Text = "&Customize..."
         '
         'ToolStripMenuItem12
         '
@@ -1267,7 +1267,7 @@ Partial Class fMain
         Me.MenuStrip1.BackColor = System.Drawing.Color.Transparent
         Me.MenuStrip1.Dock = System.Windows.Forms.DockStyle.None
         Me.MenuStrip1.Font = New System.Drawing.Font("Calibri", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem1, Me.EditToolStripMenuItem, Me.ToolsToolStripMenuItem1, Me.HelpToolStripMenuItem1})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ResultToolStripMenuItem1, Me.StyleToolStripMenuItem1, Me.ArrangeToolStripMenuItem1, Me.OtherToolStripMenuItem1})
         Me.MenuStrip1.Location = New System.Drawing.Point(425, 42)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.ShowItemToolTips = True
@@ -1275,12 +1275,12 @@ Partial Class fMain
         Me.MenuStrip1.TabIndex = 84
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'FileToolStripMenuItem1
+        'ResultToolStripMenuItem1
         '
-        Me.FileToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripMenuItem1, Me.ToolStripMenuItem13, Me.OpenToolStripMenuItem1, Me.toolStripSeparator9, Me.SaveToolStripMenuItem1, Me.SaveAsToolStripMenuItem1, Me.toolStripSeparator10, Me.ToolStripMenuItem14, Me.ToolStripMenuItem15, Me.ToolStripMenuItem16, Me.toolStripSeparator11, Me.ExitToolStripMenuItem1})
-        Me.FileToolStripMenuItem1.Name = "FileToolStripMenuItem1"
-        Me.FileToolStripMenuItem1.Size = New System.Drawing.Size(53, 20)
-        Me.FileToolStripMenuItem1.Text = "&Result"
+        Me.ResultToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripMenuItem1, Me.ToolStripMenuItem13, Me.OpenToolStripMenuItem1, Me.toolStripSeparator9, Me.SaveToolStripMenuItem1, Me.SaveAsToolStripMenuItem1, Me.toolStripSeparator10, Me.ToolStripMenuItem14, Me.ToolStripMenuItem15, Me.ToolStripMenuItem16, Me.toolStripSeparator11, Me.ExitToolStripMenuItem1})
+        Me.ResultToolStripMenuItem1.Name = "ResultToolStripMenuItem1"
+        Me.ResultToolStripMenuItem1.Size = New System.Drawing.Size(53, 20)
+        Me.ResultToolStripMenuItem1.Text = "&Result"
         '
         'NewToolStripMenuItem1
         '
@@ -1384,12 +1384,12 @@ Partial Class fMain
         Me.ExitToolStripMenuItem1.Size = New System.Drawing.Size(236, 22)
         Me.ExitToolStripMenuItem1.Text = "E&xit"
         '
-        'EditToolStripMenuItem
+        'StyleToolStripMenuItem1
         '
-        Me.EditToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mLarge, Me.mSmall, Me.mTile, Me.mList, Me.mDetails})
-        Me.EditToolStripMenuItem.Name = "EditToolStripMenuItem"
-        Me.EditToolStripMenuItem.Size = New System.Drawing.Size(46, 20)
-        Me.EditToolStripMenuItem.Text = "&Style"
+        Me.StyleToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mLarge, Me.mSmall, Me.mTile, Me.mList, Me.mDetails})
+        Me.StyleToolStripMenuItem1.Name = "StyleToolStripMenuItem1"
+        Me.StyleToolStripMenuItem1.Size = New System.Drawing.Size(46, 20)
+        Me.StyleToolStripMenuItem1.Text = "&Style"
         '
         'mLarge
         '
@@ -1426,26 +1426,26 @@ Partial Class fMain
         Me.mDetails.Size = New System.Drawing.Size(113, 22)
         Me.mDetails.Text = "Detail"
         '
-        'ToolsToolStripMenuItem1
+        'ArrangeToolStripMenuItem1
         '
-        Me.ToolsToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CustomizeToolStripMenuItem, Me.OptionsToolStripMenuItem1, Me.NoneToolStripMenuItem})
-        Me.ToolsToolStripMenuItem1.Name = "ToolsToolStripMenuItem1"
-        Me.ToolsToolStripMenuItem1.Size = New System.Drawing.Size(63, 20)
-        Me.ToolsToolStripMenuItem1.Text = "&Arrange"
+        Me.ArrangeToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AToZToolStripMenuItem, Me.ZToAToolStripMenuItem, Me.NoneToolStripMenuItem})
+        Me.ArrangeToolStripMenuItem1.Name = "ArrangeToolStripMenuItem1"
+        Me.ArrangeToolStripMenuItem1.Size = New System.Drawing.Size(63, 20)
+        Me.ArrangeToolStripMenuItem1.Text = "&Arrange"
         '
-        'CustomizeToolStripMenuItem
+        'AToZToolStripMenuItem
         '
-        Me.CustomizeToolStripMenuItem.BackColor = System.Drawing.Color.FloralWhite
-        Me.CustomizeToolStripMenuItem.Name = "CustomizeToolStripMenuItem"
-        Me.CustomizeToolStripMenuItem.Size = New System.Drawing.Size(113, 22)
-        Me.CustomizeToolStripMenuItem.Text = "&A to Z"
+        Me.AToZToolStripMenuItem.BackColor = System.Drawing.Color.FloralWhite
+        Me.AToZToolStripMenuItem.Name = "AToZToolStripMenuItem"
+        Me.AToZToolStripMenuItem.Size = New System.Drawing.Size(113, 22)
+        Me.AToZToolStripMenuItem.Text = "&A to Z"
         '
-        'OptionsToolStripMenuItem1
+        'ZToAToolStripMenuItem
         '
-        Me.OptionsToolStripMenuItem1.BackColor = System.Drawing.Color.FloralWhite
-        Me.OptionsToolStripMenuItem1.Name = "OptionsToolStripMenuItem1"
-        Me.OptionsToolStripMenuItem1.Size = New System.Drawing.Size(113, 22)
-        Me.OptionsToolStripMenuItem1.Text = "&Z to A"
+        Me.ZToAToolStripMenuItem.BackColor = System.Drawing.Color.FloralWhite
+        Me.ZToAToolStripMenuItem.Name = "ZToAToolStripMenuItem"
+        Me.ZToAToolStripMenuItem.Size = New System.Drawing.Size(113, 22)
+        Me.ZToAToolStripMenuItem.Text = "&Z to A"
         '
         'NoneToolStripMenuItem
         '
@@ -1454,12 +1454,12 @@ Partial Class fMain
         Me.NoneToolStripMenuItem.Size = New System.Drawing.Size(113, 22)
         Me.NoneToolStripMenuItem.Text = "&None"
         '
-        'HelpToolStripMenuItem1
+        'OtherToolStripMenuItem1
         '
-        Me.HelpToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem18, Me.ToolStripMenuItem17, Me.IndexToolStripMenuItem1, Me.toolStripSeparator14, Me.ToolStripMenuItem3, Me.SearchToolStripMenuItem1, Me.AboutToolStripMenuItem1})
-        Me.HelpToolStripMenuItem1.Name = "HelpToolStripMenuItem1"
-        Me.HelpToolStripMenuItem1.Size = New System.Drawing.Size(52, 20)
-        Me.HelpToolStripMenuItem1.Text = "&Other"
+        Me.OtherToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem18, Me.ToolStripMenuItem17, Me.SettingsToolStripMenuItem1, Me.toolStripSeparator14, Me.ToolStripMenuItem3, Me.AboutToolStripMenuItem1, Me.HelpToolStripMenuItem1})
+        Me.OtherToolStripMenuItem1.Name = "OtherToolStripMenuItem1"
+        Me.OtherToolStripMenuItem1.Size = New System.Drawing.Size(52, 20)
+        Me.OtherToolStripMenuItem1.Text = "&Other"
         '
         'ToolStripMenuItem18
         '
@@ -1475,13 +1475,13 @@ Partial Class fMain
         Me.ToolStripMenuItem17.Size = New System.Drawing.Size(157, 22)
         Me.ToolStripMenuItem17.Text = "&Customize"
         '
-        'IndexToolStripMenuItem1
+        'SettingsToolStripMenuItem1
         '
-        Me.IndexToolStripMenuItem1.BackColor = System.Drawing.Color.FloralWhite
-        Me.IndexToolStripMenuItem1.Name = "IndexToolStripMenuItem1"
-        Me.IndexToolStripMenuItem1.ShortcutKeys = System.Windows.Forms.Keys.F4
-        Me.IndexToolStripMenuItem1.Size = New System.Drawing.Size(157, 22)
-        Me.IndexToolStripMenuItem1.Text = "&Settings"
+        Me.SettingsToolStripMenuItem1.BackColor = System.Drawing.Color.FloralWhite
+        Me.SettingsToolStripMenuItem1.Name = "SettingsToolStripMenuItem1"
+        Me.SettingsToolStripMenuItem1.ShortcutKeys = System.Windows.Forms.Keys.F4
+        Me.SettingsToolStripMenuItem1.Size = New System.Drawing.Size(157, 22)
+        Me.SettingsToolStripMenuItem1.Text = "&Settings"
         '
         'toolStripSeparator14
         '
@@ -1495,28 +1495,28 @@ Partial Class fMain
         Me.ToolStripMenuItem3.Size = New System.Drawing.Size(157, 22)
         Me.ToolStripMenuItem3.Text = "&Go Online"
         '
-        'SearchToolStripMenuItem1
-        '
-        Me.SearchToolStripMenuItem1.BackColor = System.Drawing.Color.FloralWhite
-        Me.SearchToolStripMenuItem1.Name = "SearchToolStripMenuItem1"
-        Me.SearchToolStripMenuItem1.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.F2), System.Windows.Forms.Keys)
-        Me.SearchToolStripMenuItem1.Size = New System.Drawing.Size(157, 22)
-        Me.SearchToolStripMenuItem1.Text = "&About"
-        '
         'AboutToolStripMenuItem1
         '
         Me.AboutToolStripMenuItem1.BackColor = System.Drawing.Color.FloralWhite
         Me.AboutToolStripMenuItem1.Name = "AboutToolStripMenuItem1"
-        Me.AboutToolStripMenuItem1.ShortcutKeys = System.Windows.Forms.Keys.F1
+        Me.AboutToolStripMenuItem1.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.F2), System.Windows.Forms.Keys)
         Me.AboutToolStripMenuItem1.Size = New System.Drawing.Size(157, 22)
-        Me.AboutToolStripMenuItem1.Text = "&Help"
+        Me.AboutToolStripMenuItem1.Text = "&About"
         '
-        'FileToolStripMenuItem
+        'HelpToolStripMenuItem1
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripMenuItem, Me.ToolStripMenuItem4, Me.OpenToolStripMenuItem, Me.toolStripSeparator, Me.SaveToolStripMenuItem, Me.SaveAsToolStripMenuItem, Me.ToolStripSeparator4, Me.ToolStripMenuItem6, Me.ToolStripMenuItem5, Me.ToolStripMenuItem7, Me.ToolStripSeparator5, Me.ExitToolStripMenuItem})
-        Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
-        Me.FileToolStripMenuItem.Size = New System.Drawing.Size(53, 20)
-        Me.FileToolStripMenuItem.Text = "&Result"
+        Me.HelpToolStripMenuItem1.BackColor = System.Drawing.Color.FloralWhite
+        Me.HelpToolStripMenuItem1.Name = "HelpToolStripMenuItem1"
+        Me.HelpToolStripMenuItem1.ShortcutKeys = System.Windows.Forms.Keys.F1
+        Me.HelpToolStripMenuItem1.Size = New System.Drawing.Size(157, 22)
+        Me.HelpToolStripMenuItem1.Text = "&Help"
+        '
+        'ResultToolStripMenuItem
+        '
+        Me.ResultToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripMenuItem, Me.ToolStripMenuItem4, Me.OpenToolStripMenuItem, Me.toolStripSeparator, Me.SaveToolStripMenuItem, Me.SaveAsToolStripMenuItem, Me.ToolStripSeparator4, Me.ToolStripMenuItem6, Me.ToolStripMenuItem5, Me.ToolStripMenuItem7, Me.ToolStripSeparator5, Me.ExitToolStripMenuItem})
+        Me.ResultToolStripMenuItem.Name = "ResultToolStripMenuItem"
+        Me.ResultToolStripMenuItem.Size = New System.Drawing.Size(53, 20)
+        Me.ResultToolStripMenuItem.Text = "&Result"
         '
         'NewToolStripMenuItem
         '
@@ -1618,12 +1618,12 @@ Partial Class fMain
         Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(251, 22)
         Me.ExitToolStripMenuItem.Text = "E&xit"
         '
-        'ViewToolStripMenuItem
+        'StyleToolStripMenuItem
         '
-        Me.ViewToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mLarge55, Me.Msmall55, Me.Mtiles55, Me.Mlist55, Me.Mdetails55})
-        Me.ViewToolStripMenuItem.Name = "ViewToolStripMenuItem"
-        Me.ViewToolStripMenuItem.Size = New System.Drawing.Size(46, 20)
-        Me.ViewToolStripMenuItem.Text = "&Style"
+        Me.StyleToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mLarge55, Me.Msmall55, Me.Mtiles55, Me.Mlist55, Me.Mdetails55})
+        Me.StyleToolStripMenuItem.Name = "StyleToolStripMenuItem"
+        Me.StyleToolStripMenuItem.Size = New System.Drawing.Size(46, 20)
+        Me.StyleToolStripMenuItem.Text = "&Style"
         '
         'mLarge55
         '
@@ -1665,12 +1665,12 @@ Partial Class fMain
         Me.Mdetails55.Size = New System.Drawing.Size(99, 22)
         Me.Mdetails55.Text = "Details"
         '
-        'ToolsToolStripMenuItem
+        'ArrangeToolStripMenuItem
         '
-        Me.ToolsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.maz, Me.mza, Me.mnone})
-        Me.ToolsToolStripMenuItem.Name = "ToolsToolStripMenuItem"
-        Me.ToolsToolStripMenuItem.Size = New System.Drawing.Size(63, 20)
-        Me.ToolsToolStripMenuItem.Text = "&Arrange"
+        Me.ArrangeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.maz, Me.mza, Me.mnone})
+        Me.ArrangeToolStripMenuItem.Name = "ArrangeToolStripMenuItem"
+        Me.ArrangeToolStripMenuItem.Size = New System.Drawing.Size(63, 20)
+        Me.ArrangeToolStripMenuItem.Text = "&Arrange"
         '
         'maz
         '
@@ -1693,26 +1693,26 @@ Partial Class fMain
         Me.mnone.Size = New System.Drawing.Size(114, 22)
         Me.mnone.Text = "&None"
         '
-        'HelpToolStripMenuItem
+        'OtherToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.IndexToolStripMenuItem, Me.ContentsToolStripMenuItem, Me.toolStripSeparator8, Me.AboutToolStripMenuItem, Me.SearchToolStripMenuItem})
-        Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
-        Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(52, 20)
-        Me.HelpToolStripMenuItem.Text = "&Other"
+        Me.OtherToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SettingsToolStripMenuItem, Me.CustomizeToolStripMenuItem, Me.toolStripSeparator8, Me.AboutToolStripMenuItem, Me.HelpToolStripMenuItem})
+        Me.OtherToolStripMenuItem.Name = "OtherToolStripMenuItem"
+        Me.OtherToolStripMenuItem.Size = New System.Drawing.Size(52, 20)
+        Me.OtherToolStripMenuItem.Text = "&Other"
         '
-        'IndexToolStripMenuItem
+        'SettingsToolStripMenuItem
         '
-        Me.IndexToolStripMenuItem.BackColor = System.Drawing.Color.FloralWhite
-        Me.IndexToolStripMenuItem.Name = "IndexToolStripMenuItem"
-        Me.IndexToolStripMenuItem.Size = New System.Drawing.Size(134, 22)
-        Me.IndexToolStripMenuItem.Text = "&Settings"
+        Me.SettingsToolStripMenuItem.BackColor = System.Drawing.Color.FloralWhite
+        Me.SettingsToolStripMenuItem.Name = "SettingsToolStripMenuItem"
+        Me.SettingsToolStripMenuItem.Size = New System.Drawing.Size(134, 22)
+        Me.SettingsToolStripMenuItem.Text = "&Settings"
         '
-        'ContentsToolStripMenuItem
+        'CustomizeToolStripMenuItem
         '
-        Me.ContentsToolStripMenuItem.BackColor = System.Drawing.Color.FloralWhite
-        Me.ContentsToolStripMenuItem.Name = "ContentsToolStripMenuItem"
-        Me.ContentsToolStripMenuItem.Size = New System.Drawing.Size(134, 22)
-        Me.ContentsToolStripMenuItem.Text = "&Customize"
+        Me.CustomizeToolStripMenuItem.BackColor = System.Drawing.Color.FloralWhite
+        Me.CustomizeToolStripMenuItem.Name = "CustomizeToolStripMenuItem"
+        Me.CustomizeToolStripMenuItem.Size = New System.Drawing.Size(134, 22)
+        Me.CustomizeToolStripMenuItem.Text = "&Customize"
         '
         'toolStripSeparator8
         '
@@ -1727,12 +1727,12 @@ Partial Class fMain
         Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(134, 22)
         Me.AboutToolStripMenuItem.Text = "&About..."
         '
-        'SearchToolStripMenuItem
+        'HelpToolStripMenuItem
         '
-        Me.SearchToolStripMenuItem.BackColor = System.Drawing.Color.FloralWhite
-        Me.SearchToolStripMenuItem.Name = "SearchToolStripMenuItem"
-        Me.SearchToolStripMenuItem.Size = New System.Drawing.Size(134, 22)
-        Me.SearchToolStripMenuItem.Text = "&Help"
+        Me.HelpToolStripMenuItem.BackColor = System.Drawing.Color.FloralWhite
+        Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
+        Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(134, 22)
+        Me.HelpToolStripMenuItem.Text = "&Help"
         '
         'FolderSaveD
         '

@@ -54,7 +54,7 @@ Partial Public Class fMain
         MenuSepe.Visible = bdel.Visible
     End Sub
 
-    Private Sub IndexToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IndexToolStripMenuItem1.Click
+    Private Sub SettingsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsToolStripMenuItem1.Click
         ' Disposing the default instance makes the next access create a fresh form, so each
         ' opening starts from its designer state.
         fSettings.Dispose()
@@ -87,12 +87,12 @@ Partial Public Class fMain
         fWizard.ShowDialog()
     End Sub
 
-    Friend Sub HelpToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem1.Click
+    Friend Sub HelpToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem1.Click
         ' The /main switch is passed to Help.exe on its command line.
         Shell(CurrPath & "\Help.exe" & " /main", AppWinStyle.MinimizedFocus)
     End Sub
 
-    Private Sub SearchToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchToolStripMenuItem1.Click
+    Private Sub AboutToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem1.Click
         fAbout.Dispose()
         fAbout.ShowDialog()
     End Sub

@@ -110,11 +110,11 @@ Partial Public Class fMain
         bfinish_Click(sender, e)
     End Sub
 
-    Private Sub CustomizeToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles maz.Click, CustomizeToolStripMenuItem.Click, ToolStripMenuItem19.Click
+    Private Sub AToZToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles maz.Click, AToZToolStripMenuItem.Click, ToolStripMenuItem19.Click
         ListB.Sorting = Windows.Forms.SortOrder.Ascending
     End Sub
 
-    Private Sub OptionsToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles mza.Click, OptionsToolStripMenuItem1.Click, ToolStripMenuItem20.Click
+    Private Sub ZToAToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles mza.Click, ZToAToolStripMenuItem.Click, ToolStripMenuItem20.Click
         ListB.Sorting = Windows.Forms.SortOrder.Descending
     End Sub
 
@@ -312,7 +312,7 @@ Partial Public Class fMain
 
     End Sub
 
-    Private Sub OptionsToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles OptionsToolStripMenuItem.Click
+    Private Sub CustomizeToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles CustomizeToolStripMenuItem1.Click
         ToolStripMenuItem17_Click(sender, e)
     End Sub
 

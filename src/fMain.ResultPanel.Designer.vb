@@ -19,7 +19,7 @@ Partial Class fMain
     Friend WithEvents brefresh As System.Windows.Forms.Button
     Friend WithEvents b As System.Windows.Forms.Button
     Friend WithEvents bren As System.Windows.Forms.Button
-    Friend WithEvents FileToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ResultToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NewToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
@@ -31,15 +31,15 @@ Partial Class fMain
     Friend WithEvents ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents toolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ExitToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CustomizeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OptionsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents IndexToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SearchToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents toolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents StyleToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ArrangeToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AToZToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ZToAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OtherToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mLarge As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mSmall As System.Windows.Forms.ToolStripMenuItem

@@ -51,7 +51,7 @@ Partial Class fMain
     Friend WithEvents MenuRename As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuProp As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuSepe As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CustomizeToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents test As System.Windows.Forms.TextBox
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator

@@ -8,7 +8,7 @@ Public Class DialogTests
 
     Private Shared Sub OpenSettings(ByVal main As SollaTec.fMain, ByVal answer As Action(Of SollaTec.fSettings))
         Ui.OnDialog(Of SollaTec.fSettings)(answer)
-        main.IndexToolStripMenuItem1.PerformClick()
+        main.SettingsToolStripMenuItem1.PerformClick()
     End Sub
 
     <Fact>

@@ -64,8 +64,8 @@ Public Class ResultListTests
         Ui.Run(Sub()
                    Dim main As SollaTec.fMain = Nothing
                    SearchedFolder(main)
-                   Dim arrange = {Tuple.Create(main.CustomizeToolStripMenuItem, main.ToolStripMenuItem19, SortOrder.Ascending),
-                                  Tuple.Create(main.OptionsToolStripMenuItem1, main.ToolStripMenuItem20, SortOrder.Descending),
+                   Dim arrange = {Tuple.Create(main.AToZToolStripMenuItem, main.ToolStripMenuItem19, SortOrder.Ascending),
+                                  Tuple.Create(main.ZToAToolStripMenuItem, main.ToolStripMenuItem20, SortOrder.Descending),
                                   Tuple.Create(main.NoneToolStripMenuItem, main.ToolStripMenuItem21, SortOrder.None)}
                    For Each a In arrange
                        For Each item In {a.Item1, a.Item2}
@@ -74,9 +74,9 @@ Public Class ResultListTests
                            Assert.Equal(a.Item3, main.ListB.Sorting)
                        Next
                    Next
-                   main.CustomizeToolStripMenuItem.PerformClick()
+                   main.AToZToolStripMenuItem.PerformClick()
                    Assert.Equal("item1.txt", main.ListB.Items(0).Text)
-                   main.OptionsToolStripMenuItem1.PerformClick()
+                   main.ZToAToolStripMenuItem.PerformClick()
                    Assert.Equal("itemdir", main.ListB.Items(0).Text)
                End Sub)
     End Sub

@@ -54,7 +54,7 @@ Public Class StartTests
                                                        memory = about.lmem.Text
                                                        about.bclose.PerformClick()
                                                    End Sub)
-                   main.SearchToolStripMenuItem1.PerformClick()
+                   main.AboutToolStripMenuItem1.PerformClick()
                    Assert.Equal(": Alrotro PathFinder", title)
                    Assert.Equal(": 1.0.0.0", version)
                    Assert.Equal("© 2009-2010. J. Doe. All rights reserved", copyright)
