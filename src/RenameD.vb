@@ -15,13 +15,13 @@ Public Class RenameD
     ''' Stores the cursor's offset from the form's corner in hidden boxes; a disabled sys marks a
     ''' drag in progress.
     ''' </summary>
-    Private Sub finfo_MouseDown1(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseDown
+    Private Sub RenameD_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseDown
         x.Text = MousePosition.X - Me.Left
         y.Text = MousePosition.Y - Me.Top
         Me.Cursor = Windows.Forms.Cursors.SizeAll
         sys.Enabled = False
     End Sub
-    Private Sub finfo_MouseUp1(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseUp
+    Private Sub RenameD_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseUp
         If sys.Enabled = False Then
             ' Moves the form so the grabbed point sits under the cursor: grabbed at 100,50 and
             ' released at 600,400, the form lands at 500,350.

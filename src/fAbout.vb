@@ -61,7 +61,7 @@ Public Class fAbout
     ''' Stores the cursor's offset from the form's corner in the hidden text boxes. A disabled sys
     ''' marks a drag in progress. Only clicks on the bare form background raise this event.
     ''' </summary>
-    Private Sub finfo_MouseDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub fAbout_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         x.Text = MousePosition.X - Me.Left
         y.Text = MousePosition.Y - Me.Top
         Me.Cursor = Cursors.SizeAll
@@ -69,7 +69,7 @@ Public Class fAbout
     End Sub
 
 
-    Private Sub finfo_MouseUp1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub fAbout_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         ' The guard stops a MouseUp without a matching MouseDown from parsing empty x or y text.
         If sys.Enabled = False Then
             Me.Left = MousePosition.X - CDbl(x.Text)

@@ -65,14 +65,14 @@ Public Class fCustomz
     ''' and sys being disabled marks a drag in progress. For example, with the cursor at X 500 and
     ''' Left at 420, x holds 80.
     ''' </summary>
-    Private Sub finfo_MouseDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub fCustomz_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         x.Text = Control.MousePosition.X - Me.Left
         y.Text = Control.MousePosition.Y - Me.Top
         Me.Cursor = Cursors.SizeAll
         sys.Enabled = False
     End Sub
 
-    Private Sub finfo_MouseUp1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
+    Private Sub fCustomz_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         If (sys.Enabled = False) Then
             ' The form moves only on release, keeping the same offset: a release at X 600 with x =
             ' 80 sets Left to 520. The text is converted to a number implicitly.

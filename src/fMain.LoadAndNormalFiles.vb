@@ -1,7 +1,7 @@
 Partial Public Class fMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub finfo_MouseUp1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         If sys.Enabled = False Then
             ' Moves the form so the grab point stays under the pointer. A release at X 700 with
             ' offset 200 gives Left 500.
@@ -335,7 +335,7 @@ Partial Public Class fMain
     End Sub
 
 
-    Private Sub finfo_MouseDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         ' Keeps the grab offset between pointer and form corner for MouseUp. A pointer at X 500
         ' over a form at Left 300 stores 200.
         x.Text = MousePosition.X - Me.Left

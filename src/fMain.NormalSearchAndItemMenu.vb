@@ -484,7 +484,7 @@ Partial Public Class fMain
         ListB_DoubleClick(sender, e)
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuDel.Click
+    Private Sub MenuDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuDel.Click
         Dim toDel As String = test.Text
         If My.Computer.FileSystem.DirectoryExists(toDel) = True Then
             ' With UICancelOption.DoNothing, a cancelled dialog returns without an exception. The
@@ -510,7 +510,7 @@ Partial Public Class fMain
         End If
     End Sub
 
-    Private Sub DeleteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuXDel.Click
+    Private Sub MenuXDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuXDel.Click
         Dim toDel As String = test.Text
         If My.Computer.FileSystem.DirectoryExists(toDel) = True Then
             ' This handler deletes permanently, unlike the recycle-bin delete above.
@@ -533,7 +533,7 @@ Partial Public Class fMain
         End If
     End Sub
 
-    Private Sub RenameToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuRename.Click
+    Private Sub MenuRename_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuRename.Click
         RenameD.tpath.Text = test.Text
         ' The file name is test.Text minus the folder in testpath and one separator. For example,
         ' "C:\A\b.txt" with "C:\A" gives "b.txt".

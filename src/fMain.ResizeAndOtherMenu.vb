@@ -66,7 +66,7 @@ Partial Public Class fMain
         fCustomz.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
         Process.Start("http://creations.example")
     End Sub
 

@@ -304,7 +304,7 @@ Partial Public Class fMain
         ToolStripMenuItem16_Click(sender, e)
     End Sub
 
-    Private Sub NewSearchToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MenuSepe.Click
+    Private Sub MenuSepe_Click(sender As System.Object, e As System.EventArgs) Handles MenuSepe.Click
         NewToolStripMenuItem1_Click(sender, e)
     End Sub
 
@@ -467,20 +467,20 @@ Partial Public Class fMain
     End Sub
 
     Private Sub bren_Click(sender As System.Object, e As System.EventArgs) Handles bren.Click
-        RenameToolStripMenuItem_Click(sender, e)
+        MenuRename_Click(sender, e)
     End Sub
 
     Private Sub bdel_Click(sender As System.Object, e As System.EventArgs) Handles bdel.Click
-        ToolStripMenuItem3_Click(sender, e)
+        MenuDel_Click(sender, e)
     End Sub
 
-    Private Sub PropertiesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MenuProp.Click
+    Private Sub MenuProp_Click(sender As System.Object, e As System.EventArgs) Handles MenuProp.Click
         fproperties.Dispose()
         fproperties.ShowDialog()
     End Sub
 
     Private Sub bprop_Click(sender As System.Object, e As System.EventArgs) Handles bprop.Click
-        PropertiesToolStripMenuItem_Click(sender, e)
+        MenuProp_Click(sender, e)
     End Sub
 
     Private Sub BopenDIR_Click(sender As System.Object, e As System.EventArgs) Handles BopenDIR.Click

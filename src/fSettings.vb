@@ -44,7 +44,7 @@ Public Class fSettings
 #Region "Moving tweaking"
 
     'Moving the application // Changing the location of the application
-    Private Sub finfo_MouseDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub fSettings_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         ' Dragging the form by its background: the cursor's offset from the form's corner is kept
         ' in the hidden x and y boxes and is read back on mouse up.
         x.Text = MousePosition.X - Me.Left
@@ -54,7 +54,7 @@ Public Class fSettings
         ' alone does not move it.
         sys.Enabled = False 'This will made to warn the codes under mouse up
     End Sub
-    Private Sub finfo_MouseUp1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub fSettings_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         If sys.Enabled = False Then
             ' The form only moves when the button is released, by the offset stored at mouse down.
             Me.Left = MousePosition.X - x.Text

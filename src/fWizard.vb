@@ -35,7 +35,7 @@ Public Class fWizard
     ''' Saves the cursor's offset from the form's corner in the hidden boxes x and y. sys.Enabled =
     ''' False marks that a drag has begun.
     ''' </summary>
-    Private Sub finfo_MouseDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub fWizard_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         x.Text = Control.MousePosition.X - Me.Left
         y.Text = Control.MousePosition.Y - Me.Top
         Me.Cursor = Cursors.SizeAll
@@ -46,7 +46,7 @@ Public Class fWizard
     ''' The form moves only on release and keeps the same offset. Example: pressing at X 500 with
     ''' Left 420 stores "80", and releasing at X 600 gives Left 520.
     ''' </summary>
-    Private Sub finfo_MouseUp1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub fWizard_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         If sys.Enabled = False Then
             Me.Left = Control.MousePosition.X - x.Text
             Me.Top = Control.MousePosition.Y - y.Text

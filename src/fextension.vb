@@ -8,14 +8,14 @@ Public Class fextension
     ''' Keeps the cursor offset from the form's corner in the hidden x and y boxes; sys disabled
     ''' marks a drag.
     ''' </summary>
-    Private Sub finfo_MouseDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub fextension_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         x.Text = MousePosition.X - Left
         y.Text = MousePosition.Y - Top
         Cursor = Cursors.SizeAll
         sys.Enabled = False
     End Sub
 
-    Private Sub finfo_MouseUp1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
+    Private Sub fextension_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         If sys.Enabled = False Then
             ' Down at X 150 with Left 100 stores 50; release at 400 gives Left 350.
             Me.Left = MousePosition.X - x.Text
@@ -25,7 +25,7 @@ Public Class fextension
         End If
     End Sub
 
-    Private Sub test_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tInput.TextChanged
+    Private Sub tInput_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tInput.TextChanged
 
     End Sub
 

@@ -14,14 +14,14 @@ Public Class fmemory
     ''' <summary>
     ''' Stores the cursor's offset inside the form, and marks a move as in progress through sys.
     ''' </summary>
-    Private Sub finfo_MouseDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub fmemory_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         x.Text = MousePosition.X - Me.Left
         y.Text = MousePosition.Y - Me.Top
         Me.Cursor = Cursors.SizeAll
         sys.Enabled = False
     End Sub
 
-    Private Sub finfo_MouseUp1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
+    Private Sub fmemory_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         If sys.Enabled = False Then
             ' Keeps that offset. If it was clicked 20,10 inside and released at 300,200, the form
             ' moves to Left 280, Top 190.

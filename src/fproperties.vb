@@ -89,7 +89,7 @@ Public Class fproperties
     ''' Starts a drag: x and y keep the cursor offset from the form's corner, and a disabled sys
     ''' marks the drag as active.
     ''' </summary>
-    Private Sub alset_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub fproperties_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         x.Text = MousePosition.X - Me.Left
         y.Text = MousePosition.Y - Me.Top
         Me.Cursor = Cursors.SizeAll
@@ -99,7 +99,7 @@ Public Class fproperties
     ''' <summary>
     ''' Moves the form so the grab point stays under the cursor.
     ''' </summary>
-    Private Sub alset_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub fproperties_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         If sys.Enabled = False Then
             Me.Left = MousePosition.X - x.Text
             Me.Top = MousePosition.Y - y.Text
