@@ -27,7 +27,7 @@ Partial Class RenameD
         Me.Button6 = New System.Windows.Forms.Button
         Me.Label9 = New System.Windows.Forms.Label
         Me.Label12 = New System.Windows.Forms.Label
-        Me.test = New System.Windows.Forms.TextBox
+        Me.tnewname = New System.Windows.Forms.TextBox
         Me.lfoD = New System.Windows.Forms.Label
         Me.texten = New System.Windows.Forms.TextBox
         Me.tpath = New System.Windows.Forms.TextBox
@@ -79,13 +79,13 @@ Partial Class RenameD
         Me.Label12.TabIndex = 84
         Me.Label12.Text = "Enter new name"
         '
-        'test
+        'tnewname
         '
-        Me.test.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.test.Location = New System.Drawing.Point(110, 32)
-        Me.test.Name = "test"
-        Me.test.Size = New System.Drawing.Size(294, 21)
-        Me.test.TabIndex = 1
+        Me.tnewname.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tnewname.Location = New System.Drawing.Point(110, 32)
+        Me.tnewname.Name = "tnewname"
+        Me.tnewname.Size = New System.Drawing.Size(294, 21)
+        Me.tnewname.TabIndex = 1
         '
         'lfoD
         '
@@ -175,7 +175,7 @@ Partial Class RenameD
         Me.Controls.Add(Me.Button6)
         Me.Controls.Add(Me.Label9)
         Me.Controls.Add(Me.Label12)
-        Me.Controls.Add(Me.test)
+        Me.Controls.Add(Me.tnewname)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "RenameD"
@@ -189,7 +189,7 @@ Partial Class RenameD
     Friend WithEvents Button6 As System.Windows.Forms.Button
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents Label12 As System.Windows.Forms.Label
-    Friend WithEvents test As System.Windows.Forms.TextBox
+    Friend WithEvents tnewname As System.Windows.Forms.TextBox
     Friend WithEvents lfoD As System.Windows.Forms.Label
     Friend WithEvents texten As System.Windows.Forms.TextBox
     Friend WithEvents tpath As System.Windows.Forms.TextBox

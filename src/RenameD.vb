@@ -8,8 +8,8 @@ Public Class RenameD
         Else
             lfoD.Text = "File"
         End If
-        test.SelectAll()
-        test.Focus()
+        tnewname.SelectAll()
+        tnewname.Focus()
     End Sub
     ''' <summary>
     ''' Stores the cursor's offset from the form's corner in hidden boxes; a disabled sys marks a
@@ -43,26 +43,26 @@ Public Class RenameD
 
         'to check if it a file or folder
         If texten.Text = Nothing Then
-            If My.Computer.FileSystem.DirectoryExists(tparent.Text & "\" & test.Text & texten.Text) Then
+            If My.Computer.FileSystem.DirectoryExists(tparent.Text & "\" & tnewname.Text & texten.Text) Then
             Else
-                My.Computer.FileSystem.RenameDirectory(tpath.Text, test.Text)
+                My.Computer.FileSystem.RenameDirectory(tpath.Text, tnewname.Text)
                 Dim ist As Integer
-                ist = Convert.ToInt32(fMain.testindex.Value)
+                ist = Convert.ToInt32(fMain.nmselectedindex.Value)
                 fMain.ListB.Items(ist).Remove()
                 Dim item As ListViewItem
-                item = New ListViewItem(test.Text, 0, groupd)
+                item = New ListViewItem(tnewname.Text, 0, groupd)
                 item.SubItems.Add(tparent.Text)
                 fMain.ListB.AutoResizeColumns(ColumnHeaderAutoResizeStyle.ColumnContent)
                 fMain.ListB.Items.AddRange(New ListViewItem() {item})
             End If
         Else
-            If My.Computer.FileSystem.FileExists(tparent.Text & "\" & test.Text & texten.Text) Then
+            If My.Computer.FileSystem.FileExists(tparent.Text & "\" & tnewname.Text & texten.Text) Then
             Else
                 ' The icon is read before renaming, while the old path still exists.
                 fMain.fileicon = System.Drawing.Icon.ExtractAssociatedIcon(tpath.Text)
-                My.Computer.FileSystem.RenameFile(tpath.Text, test.Text & texten.Text)
+                My.Computer.FileSystem.RenameFile(tpath.Text, tnewname.Text & texten.Text)
                 Dim ist As Integer
-                ist = Convert.ToInt32(fMain.testindex.Value)
+                ist = Convert.ToInt32(fMain.nmselectedindex.Value)
                 fMain.ListB.Items(ist).Remove()
 
                 fMain.sys.Image = fMain.fileicon.ToBitmap
@@ -72,10 +72,10 @@ Public Class RenameD
 
                 Dim item2 As ListViewItem
                 ' Count minus one is the index of the icon just added.
-                item2 = New ListViewItem(test.Text & texten.Text, fMain.ximg - 1, groupf)
+                item2 = New ListViewItem(tnewname.Text & texten.Text, fMain.ximg - 1, groupf)
                 item2.SubItems.Add(tparent.Text)
                 Dim fsize As Long
-                fsize = My.Computer.FileSystem.GetFileInfo(tparent.Text & "\" & test.Text & texten.Text).Length
+                fsize = My.Computer.FileSystem.GetFileInfo(tparent.Text & "\" & tnewname.Text & texten.Text).Length
                 ' The division keeps a fraction, so 1536 bytes shows as 1.536KB.
                 item2.SubItems.Add(fsize / 1000 & "KB")
 

@@ -8,7 +8,7 @@ Partial Class fMain
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(fMain))
-        Me.testpath = New System.Windows.Forms.TextBox()
+        Me.tselectedpath = New System.Windows.Forms.TextBox()
         Me.bfind = New System.Windows.Forms.Button()
         Me.chkfold = New System.Windows.Forms.CheckBox()
         Me.bfold = New System.Windows.Forms.Button()
@@ -79,8 +79,8 @@ Partial Class fMain
         Me.Label12 = New System.Windows.Forms.Label()
         Me.Label11 = New System.Windows.Forms.Label()
         Me.tfnum = New System.Windows.Forms.Label()
-        Me.test = New System.Windows.Forms.TextBox()
-        Me.testindex = New System.Windows.Forms.NumericUpDown()
+        Me.tselected = New System.Windows.Forms.TextBox()
+        Me.nmselectedindex = New System.Windows.Forms.NumericUpDown()
         Me.Label13 = New System.Windows.Forms.Label()
         Me.Bstop = New System.Windows.Forms.Button()
         Me.pweb = New System.Windows.Forms.Panel()
@@ -192,7 +192,7 @@ Partial Class fMain
         Me.ItemMenu.SuspendLayout()
         Me.pfinish.SuspendLayout()
         Me.prosearch.SuspendLayout()
-        CType(Me.testindex, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nmselectedindex, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.pweb.SuspendLayout()
         Me.pcontrol.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
@@ -200,14 +200,14 @@ Partial Class fMain
         Me.Plist.SuspendLayout()
         Me.SuspendLayout()
         '
-        'testpath
+        'tselectedpath
         '
-        Me.testpath.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.testpath.Location = New System.Drawing.Point(152, 10)
-        Me.testpath.Name = "testpath"
-        Me.testpath.Size = New System.Drawing.Size(90, 21)
-        Me.testpath.TabIndex = 47
-        Me.testpath.Text = "location"
+        Me.tselectedpath.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tselectedpath.Location = New System.Drawing.Point(152, 10)
+        Me.tselectedpath.Name = "tselectedpath"
+        Me.tselectedpath.Size = New System.Drawing.Size(90, 21)
+        Me.tselectedpath.TabIndex = 47
+        Me.tselectedpath.Text = "location"
         '
         'bfind
         '
@@ -873,22 +873,22 @@ Partial Class fMain
         Me.tfnum.TabIndex = 74
         Me.tfnum.Text = "250"
         '
-        'test
+        'tselected
         '
-        Me.test.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.test.Location = New System.Drawing.Point(9, 10)
-        Me.test.Name = "test"
-        Me.test.Size = New System.Drawing.Size(137, 21)
-        Me.test.TabIndex = 72
-        Me.test.Text = "fullfile"
+        Me.tselected.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tselected.Location = New System.Drawing.Point(9, 10)
+        Me.tselected.Name = "tselected"
+        Me.tselected.Size = New System.Drawing.Size(137, 21)
+        Me.tselected.TabIndex = 72
+        Me.tselected.Text = "fullfile"
         '
-        'testindex
+        'nmselectedindex
         '
-        Me.testindex.Location = New System.Drawing.Point(458, 4)
-        Me.testindex.Name = "testindex"
-        Me.testindex.Size = New System.Drawing.Size(36, 20)
-        Me.testindex.TabIndex = 73
-        Me.testindex.Visible = False
+        Me.nmselectedindex.Location = New System.Drawing.Point(458, 4)
+        Me.nmselectedindex.Name = "nmselectedindex"
+        Me.nmselectedindex.Size = New System.Drawing.Size(36, 20)
+        Me.nmselectedindex.TabIndex = 73
+        Me.nmselectedindex.Visible = False
         '
         'Label13
         '
@@ -1014,14 +1014,14 @@ Partial Class fMain
         Me.pcontrol.Controls.Add(Me.BMediaDIRs)
         Me.pcontrol.Controls.Add(Me.BmediaFiles)
         Me.pcontrol.Controls.Add(Me.bmediaevery)
-        Me.pcontrol.Controls.Add(Me.testpath)
+        Me.pcontrol.Controls.Add(Me.tselectedpath)
         Me.pcontrol.Controls.Add(Me.bfind)
         Me.pcontrol.Controls.Add(Me.bfinish)
         Me.pcontrol.Controls.Add(Me.bevery)
         Me.pcontrol.Controls.Add(Me.bfold)
         Me.pcontrol.Controls.Add(Me.Bstop)
         Me.pcontrol.Controls.Add(Me.ListF)
-        Me.pcontrol.Controls.Add(Me.test)
+        Me.pcontrol.Controls.Add(Me.tselected)
         Me.pcontrol.Location = New System.Drawing.Point(218, 100)
         Me.pcontrol.Name = "pcontrol"
         Me.pcontrol.Size = New System.Drawing.Size(257, 372)
@@ -1939,7 +1939,7 @@ Partial Class fMain
         Me.ClientSize = New System.Drawing.Size(743, 583)
         Me.Controls.Add(Me.bsize)
         Me.Controls.Add(Me.bcheck)
-        Me.Controls.Add(Me.testindex)
+        Me.Controls.Add(Me.nmselectedindex)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.Label13)
         Me.Controls.Add(Me.lstatus)
@@ -1973,7 +1973,7 @@ Partial Class fMain
         Me.pfinish.PerformLayout()
         Me.prosearch.ResumeLayout(False)
         Me.prosearch.PerformLayout()
-        CType(Me.testindex, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.nmselectedindex, System.ComponentModel.ISupportInitialize).EndInit()
         Me.pweb.ResumeLayout(False)
         Me.pcontrol.ResumeLayout(False)
         Me.pcontrol.PerformLayout()

@@ -338,9 +338,9 @@ Partial Public Class fMain
         folds = CInt(tdnum.Text)
         fils = CInt(tfnum.Text)
         itemsnum = folds + fils
-        ' testindex is capped at the total of folders and files found. The delete handlers read it
-        ' as the list row to remove.
-        testindex.Maximum = itemsnum
+        ' nmselectedindex is capped at the total of folders and files found. The delete handlers read
+        ' it as the list row to remove.
+        nmselectedindex.Maximum = itemsnum
         lt.Text = itemsnum
 
         '===== Resizing of listview =====
@@ -477,7 +477,7 @@ Partial Public Class fMain
     End Sub
 
     Private Sub OpenContainingFolderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenContainingFolderToolStripMenuItem.Click
-        Process.Start(testpath.Text)
+        Process.Start(tselectedpath.Text)
     End Sub
 
     Private Sub ExecuteItemToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExecuteItemToolStripMenuItem.Click
@@ -485,7 +485,7 @@ Partial Public Class fMain
     End Sub
 
     Private Sub MenuDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuDel.Click
-        Dim toDel As String = test.Text
+        Dim toDel As String = tselected.Text
         If My.Computer.FileSystem.DirectoryExists(toDel) = True Then
             ' With UICancelOption.DoNothing, a cancelled dialog returns without an exception. The
             ' existence check below then keeps the row.
@@ -502,16 +502,16 @@ Partial Public Class fMain
             If My.Computer.FileSystem.FileExists(toDel) = True Then
             Else
                 Dim myindex As Integer
-                myindex = Convert.ToInt32(testindex.Value)
+                myindex = Convert.ToInt32(nmselectedindex.Value)
                 ListB.Items.Item(myindex).Remove()
                 bfinish_Click(sender, e)
-                lstatus.Text = test.Text + " was deleted."
+                lstatus.Text = tselected.Text + " was deleted."
             End If
         End If
     End Sub
 
     Private Sub MenuXDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuXDel.Click
-        Dim toDel As String = test.Text
+        Dim toDel As String = tselected.Text
         If My.Computer.FileSystem.DirectoryExists(toDel) = True Then
             ' This handler deletes permanently, unlike the recycle-bin delete above.
             My.Computer.FileSystem.DeleteDirectory(toDel, FileIO.UIOption.AllDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.DoNothing)
@@ -525,28 +525,28 @@ Partial Public Class fMain
             If My.Computer.FileSystem.FileExists(toDel) = True Then
             Else
                 Dim myindex As Integer
-                myindex = Convert.ToInt32(testindex.Value)
+                myindex = Convert.ToInt32(nmselectedindex.Value)
                 ListB.Items.Item(myindex).Remove()
                 bfinish_Click(sender, e)
-                lstatus.Text = test.Text + " was deleted."
+                lstatus.Text = tselected.Text + " was deleted."
             End If
         End If
     End Sub
 
     Private Sub MenuRename_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuRename.Click
-        RenameD.tpath.Text = test.Text
-        ' The file name is test.Text minus the folder in testpath and one separator. For example,
-        ' "C:\A\b.txt" with "C:\A" gives "b.txt".
-        Dim n As String = test.Text.Remove(0, testpath.Text.Length + 1)
-        Dim ee As String = My.Computer.FileSystem.GetFileInfo(test.Text).Extension
-        Dim ppa As String = My.Computer.FileSystem.GetFileInfo(test.Text).DirectoryName
+        RenameD.tpath.Text = tselected.Text
+        ' The file name is tselected.Text minus the folder in tselectedpath and one separator. For
+        ' example, "C:\A\b.txt" with "C:\A" gives "b.txt".
+        Dim n As String = tselected.Text.Remove(0, tselectedpath.Text.Length + 1)
+        Dim ee As String = My.Computer.FileSystem.GetFileInfo(tselected.Text).Extension
+        Dim ppa As String = My.Computer.FileSystem.GetFileInfo(tselected.Text).DirectoryName
         RenameD.tparent.Text = ppa
         RenameD.texten.Text = ee
         ' The extension is stripped, so "b.txt" with ".txt" gives "b". With no extension, ee is
         ' empty and the name stays as it is.
         n = n.Remove(n.Length - ee.Length, ee.Length)
-        RenameD.test.Text = n
-        RenameD.test.Focus()
+        RenameD.tnewname.Text = n
+        RenameD.tnewname.Focus()
         RenameD.ShowDialog()
     End Sub
 

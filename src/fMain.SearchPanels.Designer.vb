@@ -1,7 +1,7 @@
 Partial Class fMain
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents testpath As System.Windows.Forms.TextBox
+    Friend WithEvents tselectedpath As System.Windows.Forms.TextBox
     Friend WithEvents bfind As System.Windows.Forms.Button
     Friend WithEvents chkfold As System.Windows.Forms.CheckBox
     Friend WithEvents bfold As System.Windows.Forms.Button
@@ -53,12 +53,12 @@ Partial Class fMain
     Friend WithEvents MenuSepe As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CustomizeToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents test As System.Windows.Forms.TextBox
+    Friend WithEvents tselected As System.Windows.Forms.TextBox
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuDel As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents testindex As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nmselectedindex As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label13 As System.Windows.Forms.Label
     Friend WithEvents Bstop As System.Windows.Forms.Button
     Friend WithEvents pweb As System.Windows.Forms.Panel

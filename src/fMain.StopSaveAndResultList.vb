@@ -82,7 +82,7 @@ Partial Public Class fMain
         Else
             ' Anything that is not an existing file, such as a folder, is shown in the built-in
             ' browser instead.
-            web.Navigate(test.Text, False)
+            web.Navigate(tselected.Text, False)
             pweb.Visible = True
             Plist.Visible = False
         End If
@@ -93,9 +93,9 @@ Partial Public Class fMain
         ' Disabled before the hit test, so a click on empty space leaves it off.
         bfold.Enabled = False
         If Not itmp Is Nothing Then
-            testindex.Value = itmp.Index
-            test.Text = itmp.SubItems(1).Text & "\" & itmp.Text
-            testpath.Text = itmp.SubItems(1).Text
+            nmselectedindex.Value = itmp.Index
+            tselected.Text = itmp.SubItems(1).Text & "\" & itmp.Text
+            tselectedpath.Text = itmp.SubItems(1).Text
             Try
                 ' Keeps the first five characters of the group text; a shorter text throws and
                 ' lands in the Catch below.
@@ -103,7 +103,7 @@ Partial Public Class fMain
                     bfind.Enabled = False
                     bfold.Enabled = True
                 Else
-                    Dim ext As String = My.Computer.FileSystem.GetFileInfo(test.Text).Extension
+                    Dim ext As String = My.Computer.FileSystem.GetFileInfo(tselected.Text).Extension
                     ext = ext.ToLower
                     ' These extensions turn bfind off; any other turns it on.
                     If ext = ".jpg" Or ext = ".srt" Or ext = ".xml" Or ext = ".bmp" Or ext = ".zip" Or ext = ".htm" Or ext = ".png" Or ext = ".txt" Or ext = ".gif" Or ext = ".art" Or ext = ".xbm" Or ext = ".au" Then
@@ -127,17 +127,17 @@ Partial Public Class fMain
             End Try
         Next
 
-        ' Exactly one selected item fills the test fields; zero or several items go through
+        ' Exactly one selected item fills the selection fields; zero or several items go through
         ' Bdisable_Click instead.
         If ListB.SelectedItems.Count = 1 Then
-            testindex.Value = ListB.SelectedItems(0).Index
-            test.Text = ListB.SelectedItems(0).SubItems(1).Text & "\" & ListB.SelectedItems(0).Text
-            testpath.Text = ListB.SelectedItems(0).SubItems(1).Text
+            nmselectedindex.Value = ListB.SelectedItems(0).Index
+            tselected.Text = ListB.SelectedItems(0).SubItems(1).Text & "\" & ListB.SelectedItems(0).Text
+            tselectedpath.Text = ListB.SelectedItems(0).SubItems(1).Text
             If ListB.SelectedItems(0).Group.ToString.Remove(5, ListB.SelectedItems(0).Group.ToString.Length - 5) = "Folde" Then
                 bfind.Enabled = False
                 bfold.Enabled = True
             Else
-                Dim ext As String = My.Computer.FileSystem.GetFileInfo(test.Text).Extension
+                Dim ext As String = My.Computer.FileSystem.GetFileInfo(tselected.Text).Extension
                 ext = ext.ToLower
                 If ext = ".jpg" Or ext = ".srt" Or ext = ".xml" Or ext = ".bmp" Or ext = ".zip" Or ext = ".htm" Or ext = ".png" Or ext = ".txt" Or ext = ".gif" Or ext = ".art" Or ext = ".xbm" Or ext = ".au" Then
                     bfind.Enabled = False

@@ -17,11 +17,11 @@ Public Class fproperties
         Me.BackColor = My.Settings.BackCLR
         ldrtpic.BackgroundImage = My.Resources.Folder1.ToBitmap
         ListB.Items.Clear()
-        selected = (fMain.test.Text)
+        selected = (fMain.tselected.Text)
         lName.Text = My.Computer.FileSystem.GetFileInfo(selected).Name
         Lpath.Text = My.Computer.FileSystem.GetParentPath(selected)
         If My.Computer.FileSystem.FileExists(selected) Then
-            fileicon = Icon.ExtractAssociatedIcon(fMain.test.Text)
+            fileicon = Icon.ExtractAssociatedIcon(fMain.tselected.Text)
             ldrtpic.BackgroundImage = fileicon.ToBitmap
             Dim ddon As String = selected
             If My.Computer.FileSystem.FileExists(ddon) Then

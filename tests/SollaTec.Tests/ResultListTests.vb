@@ -166,7 +166,7 @@ Public Class ResultListTests
                    Dim rename = Sub(name As String, newName As String)
                                     SelectRow(main, name)
                                     Ui.OnDialog(Of SollaTec.RenameD)(Sub(dialog)
-                                                                         dialog.test.Text = newName
+                                                                         dialog.tnewname.Text = newName
                                                                          dialog.Button1.PerformClick()
                                                                      End Sub)
                                     main.MenuRename.PerformClick()
