@@ -219,8 +219,11 @@ Public Class ResultListTests
                                         main.MenuProp.PerformClick()
                                     End Sub
                    Control.CheckForIllegalCrossThreadCalls = True
-                   showFolder()
-                   Control.CheckForIllegalCrossThreadCalls = False
+                   Try
+                       showFolder()
+                   Finally
+                       Control.CheckForIllegalCrossThreadCalls = False
+                   End Try
                    Assert.Equal({"itemdir", "1.953 KB"}, shown)
                    ' The dialog's worker keeps root's rights here, so only the dialog's own listing is denied.
                    Directory.CreateDirectory(Path.Combine(root, "itemdir", "locked"))
